@@ -9,7 +9,7 @@ Partial Public Class frmMain
 #Region "Windows Form Designer generated code "
 #End Region
 
-	Private Sub frmMain_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub frmMain_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 
         ' Activation can happen many times, so the Contains check keeps the password-only tone
         ' from being added more than once.
@@ -21,7 +21,7 @@ Partial Public Class frmMain
 	''' Order matters here. The language must be read before controls are labelled, and Init must
 	''' exist before the first Init(...) lookup further down.
 	''' </summary>
-	Private Sub Mainfrm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Mainfrm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         'Read language file
         ModVar.LoadXML()
@@ -67,11 +67,11 @@ Partial Public Class frmMain
             .lblGemeente.Text = Init(58)
             .lblDatumOnderhoud.Text = Init(59)
             .lblReferentienummer.Text = Init(60)
-            .chkBatterijTest.Text = Init(19)
-            .chkSiemensMeting.Text = Init(19)
-            .chkHoldoffmeting.Text = Init(19)
-            .chkGeluidsTest.Text = Init(19)
-            .chkTampertest.Text = Init(19)
+            .chkBatterijTest.Text = Init(10)
+            .chkSiemensMeting.Text = Init(10)
+            .chkHoldoffmeting.Text = Init(10)
+            .chkGeluidsTest.Text = Init(10)
+            .chkTampertest.Text = Init(10)
 
             ' init sireneToon
             .cmbSireneToon.Items.Add(Init(1))
@@ -93,7 +93,7 @@ Partial Public Class frmMain
             .cmbGebalanceerd.Items.Add(ml_string(234, "Niet actief"))
 
             ' Init Remote
-            .cmbRemote.Items.Add(Init(19))
+            .cmbRemote.Items.Add(Init(10))
             .cmbRemote.Items.Add(Init(11))
             .cmbRemote.Items.Add(Init(12))
 

@@ -138,7 +138,7 @@ Partial Public Class frmMain
         If IngesteldSirene.Batterijtest Then
             lblParBatterijtest.Text = Init(9)
         Else
-            lblParBatterijtest.Text = Init(5)
+            lblParBatterijtest.Text = Init(10)
 
         End If
         lblParInstallatienummer.Text = IngesteldSirene.Installatienummer.ToString()
@@ -158,12 +158,12 @@ Partial Public Class frmMain
         If IngesteldSirene.Geluidstest Then
             lblGeluidsTest.Text = Init(9)
         Else
-            lblGeluidsTest.Text = Init(5)
+            lblGeluidsTest.Text = Init(10)
         End If
         If IngesteldSirene.Tampertest Then
             lblTampertest.Text = Init(9)
         Else
-            lblTampertest.Text = Init(5)
+            lblTampertest.Text = Init(10)
         End If
         lblFirmWareVersie.Text = IngesteldSirene.Firmware.ToString()
         ' The siren type comes from the firmware number modulo 5. For example, firmware 23 gives 3
@@ -181,7 +181,7 @@ Partial Public Class frmMain
         End Select
         Select Case IngesteldSirene.RemoteTestActiveren
             Case 0 'niet actief
-                lblRemoteTest.Text = Init(5)
+                lblRemoteTest.Text = Init(10)
             Case 1
                 lblRemoteTest.Text = Init(11)
             Case 2
@@ -664,7 +664,7 @@ Partial Public Class frmMain
         If chkSiemensMeting.Checked Then
             chkSiemensMeting.Text = Init(9)
         Else
-            chkSiemensMeting.Text = Init(5)
+            chkSiemensMeting.Text = Init(10)
 
 
         End If
@@ -674,7 +674,7 @@ Partial Public Class frmMain
         If chkHoldoffmeting.Checked Then
             chkHoldoffmeting.Text = Init(9)
         Else
-            chkHoldoffmeting.Text = Init(5)
+            chkHoldoffmeting.Text = Init(10)
         End If
     End Sub
 
@@ -682,7 +682,7 @@ Partial Public Class frmMain
         If chkGeluidsTest.Checked Then
             chkGeluidsTest.Text = Init(9)
         Else
-            chkGeluidsTest.Text = Init(5)
+            chkGeluidsTest.Text = Init(10)
         End If
     End Sub
 
@@ -690,7 +690,7 @@ Partial Public Class frmMain
         If chkTampertest.Checked Then
             chkTampertest.Text = Init(9)
         Else
-            chkTampertest.Text = Init(5)
+            chkTampertest.Text = Init(10)
         End If
     End Sub
 
@@ -698,7 +698,7 @@ Partial Public Class frmMain
         If chkBatterijTest.Checked Then
             chkBatterijTest.Text = Init(9)
         Else
-            chkBatterijTest.Text = Init(5)
+            chkBatterijTest.Text = Init(10)
 
 
         End If
@@ -775,7 +775,7 @@ Partial Public Class frmMain
                 ml_string(306, "Mogen de klantengegevens worden opgeslagen?"), MsgBoxStyle.OkCancel, ml_string(307, "Klantengegevens"))
                 If antw = MsgBoxResult.Ok Then
 
-                    updatecust()
+                    updatecustomer()
                     bChangedCustomer = False
                 End If
             End If
