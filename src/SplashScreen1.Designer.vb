@@ -41,7 +41,6 @@ Partial Class SplashScreen1
         '
         'SplashTimer
         '
-        Me.SplashTimer.Enabled = True
         Me.SplashTimer.Interval = 2000
         '
         'SplashScreen1
