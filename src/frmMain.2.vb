@@ -44,7 +44,7 @@ Partial Public Class frmMain
         Me.lblStraat = New System.Windows.Forms.Label()
         Me.lblContactPersoon = New System.Windows.Forms.Label()
         Me.lblBedrijf = New System.Windows.Forms.Label()
-        Me.SerialPort = New System.IO.Ports.SerialPort(Me.components)
+        Me.SerialPort = New MonoSerialPort(Me.components)
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.lblTypeSIrene = New System.Windows.Forms.Label()
         Me.lblSireneType = New System.Windows.Forms.Label()

@@ -144,6 +144,12 @@ Partial Public Class frmMain
             Call readCustomerXML()
             Call findcustomer(1, txtInstallatienummer.Text)
 
+            Dim strCom As String
+            strCom = ml_string(165, "ComPoort is gesloten")
+            ' This right-aligns the text in 22 characters, so a 20-character text gets 2 leading
+            ' spaces. A translation longer than 22 characters makes Space get a negative count, which
+            ' throws.
+            ToolStripStatusCom.Text = Space(22 - Len(strCom)) & strCom
             ' initiate serial communication
             InitSerial()
 
@@ -167,13 +173,6 @@ Partial Public Class frmMain
 
         VisualPositieLeft = lstSiemenswaarde.Left
         VisualPositieRight = LstEvenementen.Left
-
-        Dim strCom As String
-        strCom = ml_string(165, "ComPoort is gesloten")
-        ' This right-aligns the text in 22 characters, so a 20-character text gets 2 leading
-        ' spaces. A translation longer than 22 characters makes Space get a negative count, which
-        ' throws.
-        ToolStripStatusCom.Text = Space(22 - Len(strCom)) & strCom
 
         ' Both test times are reset to 3 on every load, whatever was used before.
         UpDownGeluidtesttijd.Value = 3

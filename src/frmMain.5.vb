@@ -133,6 +133,8 @@ Partial Public Class frmMain
         End With
         Me.SerialPort.Open()
         Me.bStatusCom = True
+        ' The first Table2 then seeds the settings to send from the siren's own.
+        Me.bStartupCommunication = True
 
         Exit Sub
 
@@ -205,7 +207,7 @@ SetSerialError:
         ElseIf Me.bRetransmit = True Then
             Me.SerialPort.RtsEnable = True
             txCount = serTxBuf(0) + 2
-            Me.SerialPort.Write(Me.serTxBuf, 0, txCount)
+            Me.SerialPort.Write(Me.serTxBuf, 1, txCount)
             Me.bSerBusy = True
             Me.bRetransmit = False
             Me.nTimeOut = MaxTimeout
@@ -447,6 +449,11 @@ SetSerialError:
         RxLsb = serRxBuf(17)
         Dectemp = (RxMsb * 256 + RxLsb)
         IngesteldSirene.Installatienummer = Dectemp
+        ' Bytes 18 to 21 report the tests in the order of the parameter frame's bytes 10 to 13.
+        IngesteldSirene.Holdofftest = serRxBuf(18) <> 0
+        IngesteldSirene.Siemenstest = serRxBuf(19) <> 0
+        IngesteldSirene.Geluidstest = serRxBuf(20) <> 0
+        IngesteldSirene.Tampertest = serRxBuf(21) <> 0
 
         RxMsb = serRxBuf(22)
         RxLsb = serRxBuf(23)
@@ -768,6 +775,9 @@ SetSerialError:
     End Sub
     Private Sub ml_UpdateControls()
         Me.Text = ml_string(72, "RENDAVAN Remote Maintenance Software")
+        strGraad4 = ml_string(396, "Graad 4")
+        strProfessional = ml_string(397, "Professional")
+        strInvisible = ml_string(398, "Invisible")
 
         Me.GrpBoxKlantengegevens.Text = ml_string(13, "Klantengegevens")
         Me.lblBedrijf.Text = ml_string(23, "Bedrijf")

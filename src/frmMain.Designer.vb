@@ -3,7 +3,7 @@ Partial Class frmMain
 
     Friend WithEvents StatusCom As System.Windows.Forms.StatusStrip
     Friend WithEvents GrpBoxKlantengegevens As System.Windows.Forms.GroupBox
-    Friend WithEvents SerialPort As System.IO.Ports.SerialPort
+    Friend WithEvents SerialPort As MonoSerialPort
     Friend WithEvents lblReferentie As System.Windows.Forms.Label
     Friend WithEvents lblOnderhoudstechnieker As System.Windows.Forms.Label
     Friend WithEvents lblPostCode As System.Windows.Forms.Label

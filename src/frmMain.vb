@@ -73,11 +73,11 @@ Partial Public Class frmMain
     Public CheckTimeFormat As clsCheckTimeFormat
     ''' <summary>
     ''' Field arrays declared without bounds start as Nothing. They must be sized, for example with
-    ''' ReDim, before any indexing or Length call, or a NullReferenceException follows. The same
-    ''' holds for every unbounded array in this region, including serRxBuf and serTxBuf.
+    ''' ReDim, before any indexing or Length call, or a NullReferenceException follows. The event
+    ''' arrays are sized in Mainfrm_Load; the conductance values and serRxBuf and serTxBuf here.
     ''' </summary>
-    Public SiemensWaarde() As Integer
-    Public SiemensOldWaarde() As Integer
+    Public SiemensWaarde(MAXSIEMENSWAARDE) As Integer
+    Public SiemensOldWaarde(MAXSIEMENSWAARDE) As Integer
     Public Evenementen() As clsEvenement
     Private EvenementenOld() As clsEvenement
     Private SortEvenement() As clsEvenement
@@ -140,8 +140,8 @@ Partial Public Class frmMain
     Dim nChecksum As Integer
     Public nCommStatus As Integer
     Dim MaxTimeout As Integer
-    Dim serRxBuf() As Byte
-    Dim serTxBuf() As Byte
+    Dim serRxBuf(MAXRXBUF) As Byte
+    Dim serTxBuf(MAXTXBUF) As Byte
     Dim nRxCount As Integer
     Dim nTxCount As Integer
     Dim nTimeoutStartCommunication As Integer
