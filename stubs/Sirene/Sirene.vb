@@ -137,7 +137,7 @@ Public Module Sirene
     End Function
 
     ''' <summary>Length byte (255 for the 256 bytes of Table1), the data, and their XOR.</summary>
-    Private Function Tabel(ByVal data() As Byte) As Byte()
+    Public Function Tabel(ByVal data() As Byte) As Byte()
         Dim t(data.Length + 1) As Byte
         t(0) = CByte(If(data.Length = 256, 255, data.Length))
         data.CopyTo(t, 1)
@@ -145,7 +145,7 @@ Public Module Sirene
         Return t
     End Function
 
-    Private Function Checksum(ByVal data() As Byte, ByVal start As Integer, ByVal count As Integer) As Byte
+    Public Function Checksum(ByVal data() As Byte, ByVal start As Integer, ByVal count As Integer) As Byte
         Dim x As Byte = 0
         For i As Integer = start To start + count - 1
             x = x Xor data(i)

@@ -1,0 +1,115 @@
+''' <summary>The serial jobs, through frmMain and the siren stand-in on a pseudo-terminal.</summary>
+<TestFixture>
+Public Class SerialTests
+
+    <Test>
+    Public Sub ReadShowsTheSirenAndItsLossShowsFailure()
+        Dim sirene As New SireneProces()
+        Dim f As frmMain
+        Try
+            f = sirene.StartWithSirene()
+            Assert.That(f.lblParSirenetijd.Text, [Is].EqualTo("4 min"))
+            Assert.That(f.lblParSirenetoon.Text, [Is].EqualTo("3"))
+            Assert.That(f.lblParPolariteit.Text, [Is].EqualTo("Positief"))
+            Assert.That(f.lblFirmWareVersie.Text, [Is].EqualTo("20"))
+            Assert.That(f.lblTypeSIrene.Text, [Is].EqualTo("Graad 4"))
+            Assert.That(f.lblIndienst.Text, [Is].EqualTo("7"))
+            Assert.That(f.LstEvenementen.Items(0), Does.Match("^  01    1    18    45    tamper +actief"))
+            Assert.That(f.lstSiemenswaarde.Items(0), [Is].EqualTo("   001        10"))
+            ' The first read seeds the settings to change.
+            Assert.That(f.UpDownSirentijd.Value, [Is].EqualTo(4))
+            Assert.That(f.cmbSireneToon.SelectedIndex, [Is].EqualTo(2))
+        Finally
+            sirene.Dispose()
+        End Try
+        Assert.That(PumpUntil(Function() f.ToolStripStatusDevice.Text.StartsWith("Verbinding met de sirene is niet geslaagd"), 10000))
+        Assert.That(f.lblParSirenetijd.Text, [Is].EqualTo("???"))
+    End Sub
+
+    <Test>
+    Public Sub ComPoortOpenenAndSluitenShowThePortState()
+        Using sirene As New SireneProces()
+            Dim f As frmMain = sirene.StartWithSirene()
+            Assert.That(f.ToolStripStatusCom.Text.Trim(), [Is].EqualTo("ComPoort is geopend"))
+            f.OpenenToolStripMenuItem.PerformClick()
+            Assert.That(f.SerialPort.IsOpen, [Is].False)
+            Assert.That(PumpUntil(Function() f.ToolStripStatusCom.Text.Trim() = "ComPoort is gesloten", 2000))
+            Assert.That(f.OpenenToolStripMenuItem.Text, [Is].EqualTo("ComPoort Openen"))
+            f.OpenenToolStripMenuItem.PerformClick()
+            Assert.That(f.ToolStripStatusCom.Text.Trim(), [Is].EqualTo("ComPoort is geopend"))
+            Assert.That(f.OpenenToolStripMenuItem.Text, [Is].EqualTo("ComPoort Sluiten"))
+            Assert.That(PumpUntil(Function() SireneProces.Geslaagd(f), 10000))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ZoekenFindsTheSirensPortAndOkSavesIt()
+        Using sirene As New SireneProces()
+            Dim folder As String = NewFolder()
+            Dim f As frmMain = StartMain(folder)
+            Dim gevonden As String = Nothing
+            OnDialog(Sub(d)
+                         Dim e As frmEigenschappen = DirectCast(d, frmEigenschappen)
+                         e.btnSearch.PerformClick()
+                         PumpUntil(Function() e.btnSearch.Enabled, 120000)
+                         gevonden = e.lblCommunication.Text
+                         e.OK_Button.PerformClick()
+                     End Sub)
+            f.EigenschappenToolStripMenuItem.PerformClick()
+            Assert.That(gevonden, [Is].EqualTo("Com poort is geopend en verbinding is geslaagd."))
+            Assert.That(File.ReadAllText(Path.Combine(folder, "Intelli.xml")), Does.Contain("<COMPORT>" & SireneProces.Poort & "</COMPORT>"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ToepassenProgramsTheSirenAndTheReadBackShowsIt()
+        Using sirene As New SireneProces()
+            Dim f As frmMain = sirene.StartWithSirene()
+            f.UpDownSirentijd.Value = 6
+            f.cmbSireneToon.SelectedIndex = 5
+            f.txtInstallatienummer.Text = "4321"
+            f.btnSirenProgrammatie.PerformClick()
+            Assert.That(PumpUntil(Function() f.lblParInstallatienummer.Text = "4321", 10000))
+            Assert.That(sirene.Uitvoer, Does.Contain("toon 6, sirenetijd 65500, polariteit 1"))
+            Assert.That(f.lblParSirenetoon.Text, [Is].EqualTo("6"))
+            Assert.That(f.lblParSirenetijd.Text, [Is].EqualTo("6 min"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub InstallerTestCountsDownAndShowsItsResult()
+        Using sirene As New SireneProces()
+            Dim f As frmMain = sirene.StartWithSirene()
+            f.chkGeluidsTest.Checked = True
+            f.UpDownGeluidtesttijd.Value = 1
+            f.btnInstallateurtesten.PerformClick()
+            Assert.That(f.ToolStripProgressBarCom.Maximum, [Is].EqualTo(9))
+            Assert.That(PumpUntil(Function() f.ToolStripStatusDevice.Text.StartsWith("Sirene aan het testen"), 5000))
+            Assert.That(PumpUntil(Function() Not f.ToolStripProgressBarCom.Visible AndAlso SireneProces.Geslaagd(f), 15000), "the countdown ends")
+            Assert.That(sirene.Uitvoer, Does.Contain("testen 0010, geluidtesttijd 180"))
+            Assert.That(PumpUntil(Function() f.lblGeluidsTest.Text = "actief", 5000))
+            Assert.That(f.chkGeluidsTest.Checked, [Is].False)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AdvancedSettingsGoIntoTheNextFrameAndWarnOnAMouseChange()
+        Using sirene As New SireneProces()
+            Dim f As frmMain = sirene.StartWithSirene()
+            Dim waarschuwing As String = Nothing
+            OnDialog(Sub(d)
+                         Dim a As frmAdvanced = DirectCast(d, frmAdvanced)
+                         Assert.That(a.cmbRemote.Visible, "firmware 20 shows the remote test")
+                         OnDialog(Sub(m) waarschuwing = MessageText(m))
+                         a.GetType().GetMethod("cmbRemote_MouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a, {Nothing, Nothing})
+                         a.cmbRemote.SelectedIndex = 1
+                         a.cmbBatterijfoutdetectie.SelectedIndex = 1
+                         a.btnInstallateurtesten.PerformClick()
+                     End Sub)
+            f.GeavanceerdToolStripMenuItem.PerformClick()
+            Assert.That(waarschuwing, Does.StartWith("Waarschuwing !"))
+            Assert.That(PumpUntil(Function() sirene.Uitvoer.Contains("fout/remote 11"), 10000))
+            Assert.That(PumpUntil(Function() f.lblRemoteTest.Text = "actief, protocol1", 5000))
+        End Using
+    End Sub
+End Class
