@@ -33,6 +33,9 @@ Public Module Program
 
     Public Function StartMain(ByVal folder As String) As frmMain
         Directory.SetCurrentDirectory(folder)
+        ' As in a new process: ModVar's defaults, and no main window yet.
+        strComPort = "COM1"
+        strLang = "0"
         Global.RendaVan.My.MyProject.Forms.frmMain = Nothing
         MainForm.Show()
         Pump(100)
