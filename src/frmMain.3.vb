@@ -318,6 +318,10 @@ VOUT:
         End Select
     End Sub
 
+    Private Sub GegevensToolStripMenuItem_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GegevensToolStripMenuItem.Click
+        frmGegevens.ShowDialog()
+    End Sub
+
     Private Sub InfoToolStripMenuItem1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles InfoToolStripMenuItem1.Click
         AboutBox1.ShowDialog()
     End Sub

@@ -111,6 +111,9 @@ Partial Public Class frmMain
         End If
         txtInstallatienummer.Text = InstelSirene.Installatienummer
         ModVar.findcustomer(1, txtInstallatienummer.Text)
+        ' findcustomer refills the event texts from Customer.xml; a forced redraw puts the events
+        ' just read back in them.
+        visualEvenement(True)
     End Sub
 
     Private Sub visualingesteldsirene()
@@ -515,6 +518,8 @@ Partial Public Class frmMain
                 str = str & Space(4) & visualActieEvenement(SortEvenement(i).NrEvenement, SortEvenement(i).ActieEvenement)
                 LstEvenementen.Items.Add(str)
             Next
+            ' A save stores the events and measurements last read.
+            SaveEvenementen()
 
         End If
     End Sub
@@ -694,6 +699,19 @@ Partial Public Class frmMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' As frmAdvanced does: only a change made with the mouse raises the tamper warning that
+    ''' btnSirenProgrammatie_Click shows before sending.
+    ''' </summary>
+    Private Sub cmbGebalanceerd_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles cmbGebalanceerd.MouseUp
+        bChangedBalanced = True
+    End Sub
+
+    Private Sub cmbGebalanceerd_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbGebalanceerd.SelectedIndexChanged
+        If bChangedBalanced Then bChangedRemoteTest = True
+        bChangedBalanced = False
+    End Sub
+
     Private Sub chkBatterijTest_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBatterijTest.CheckedChanged
         If chkBatterijTest.Checked Then
             chkBatterijTest.Text = Init(9)
@@ -758,6 +776,18 @@ Partial Public Class frmMain
         chkTampertest.Checked = InstelSirene.Tampertest
 
     End Sub
+    Private Sub btnOpslaan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpslaan.Click
+        ModVar.updatecustomer()
+    End Sub
+
+    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+        ModVar.findcustomer(SCREENFRMMAIN, txtInstallatienummer.Text)
+    End Sub
+
+    Private Sub btnNieuwInstal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNieuwInstal.Click
+        ModVar.findNextInstallatienummer()
+    End Sub
+
     Private Sub btnSirenProgrammatie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSirenProgrammatie.Click
         ' The accepted range is 1 to 65535, the largest unsigned 16-bit value. The checks run
         ' before sendParSirene, which converts the same text.

@@ -101,7 +101,7 @@ Public Class SerialTests
                          Dim a As frmAdvanced = DirectCast(d, frmAdvanced)
                          Assert.That(a.cmbRemote.Visible, "firmware 20 shows the remote test")
                          OnDialog(Sub(m) waarschuwing = MessageText(m))
-                         a.GetType().GetMethod("cmbRemote_MouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a, {Nothing, Nothing})
+                         RecordTests.MouseUp(a.cmbRemote)
                          a.cmbRemote.SelectedIndex = 1
                          a.cmbBatterijfoutdetectie.SelectedIndex = 1
                          a.btnInstallateurtesten.PerformClick()
