@@ -218,6 +218,51 @@ Partial Public Class frmMain
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Offers the fifteen languages under the Taal menu, by the names visualLanguage shows.
+    ''' </summary>
+    Private Sub TaalToolStripMenuItem_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TaalToolStripMenuItem.Click
+        If TaalToolStripMenuItem.DropDownItems.Count = 0 Then
+            Dim huidig As String = strLang
+            For taal As Integer = 0 To 14
+                strLang = CStr(taal)
+                visualLanguage()
+                TaalToolStripMenuItem.DropDownItems.Add(lblLanguage.Text, Nothing, AddressOf TaalGekozen).Tag = strLang
+            Next
+            strLang = huidig
+            visualLanguage()
+            TaalToolStripMenuItem.ShowDropDown()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Stores the chosen language, reads its strings and relabels the window; the combo boxes keep
+    ''' their choice. The other windows take it when they next open.
+    ''' </summary>
+    Private Sub TaalGekozen(ByVal sender As Object, ByVal e As EventArgs)
+        Dim toon As Integer = cmbSireneToon.SelectedIndex
+        Dim polariteit As Integer = cmbPolariteit.SelectedIndex
+        Dim gebalanceerd As Integer = cmbGebalanceerd.SelectedIndex
+        Dim remote As Integer = cmbRemote.SelectedIndex
+        Dim frequentie As Integer = cmbBatterijtestfrequentie.SelectedIndex
+
+        strLang = CStr(CType(sender, ToolStripItem).Tag)
+        SaveXML()
+        ModLang.Readlanguage(strLang)
+        ml_UpdateControls()
+        ml_UpdateCurrentCmd()
+        ml_UpdateCurrentControls()
+        visualLanguage()
+
+        cmbSireneToon.SelectedIndex = toon
+        cmbPolariteit.SelectedIndex = polariteit
+        cmbGebalanceerd.SelectedIndex = gebalanceerd
+        cmbRemote.SelectedIndex = remote
+        cmbBatterijtestfrequentie.SelectedIndex = frequentie
+        ' The names are made again, in the new language, on the next click.
+        TaalToolStripMenuItem.DropDownItems.Clear()
+    End Sub
+
 	Public Sub visualComStatus()
 		' procedure to visualise serial status
 		

@@ -868,7 +868,6 @@ SetSerialError:
         Me.BestandToolStripMenuItem.Text = ml_string(381, "Bestand")
         Me.AfsluitenToolStripMenuItem.Text = ml_string(382, "Afsluiten")
         Me.CommunicatieToolStripMenuItem.Text = ml_string(383, "Communicatie")
-        Me.OpenenToolStripMenuItem.Text = ml_string(65, "ComPoort Openen")
         Me.EigenschappenToolStripMenuItem.Text = ml_string(384, "Eigenschappen")
         Me.GeavanceerdToolStripMenuItem.Text = ml_string(86, "Geavanceerd")
         Me.GegevensToolStripMenuItem.Text = ml_string(388, "Gegevens")
