@@ -367,6 +367,30 @@ VOUT:
         frmGegevens.ShowDialog()
     End Sub
 
+    Private Sub LoginToolStripMenuItem_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles LoginToolStripMenuItem.Click
+        frmLogin.ShowDialog()
+    End Sub
+
+    Private Sub btnVisualEvenement_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnVisualEvenement.Click
+        visualDebugEvenementen()
+        frmTryEvenement.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Checked, the events list takes the place of the Batterijmeetwaarde list (VisualPositieLeft)
+    ''' and that list the place of the events (VisualPositieRight); unchecked puts them back. Each
+    ''' header panel moves with its list.
+    ''' </summary>
+    Private Sub chkBoxVisualEvenement_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBoxVisualEvenement.CheckedChanged
+        Dim evenementen As Integer = If(chkBoxVisualEvenement.Checked, VisualPositieLeft, VisualPositieRight)
+        Dim siemens As Integer = If(chkBoxVisualEvenement.Checked, VisualPositieRight, VisualPositieLeft)
+        TableLayoutEvenementen.Left += evenementen - LstEvenementen.Left
+        TableLayoutPanel3.Left += evenementen - LstEvenementen.Left
+        TableLayoutSiemenswaarde.Left += siemens - lstSiemenswaarde.Left
+        LstEvenementen.Left = evenementen
+        lstSiemenswaarde.Left = siemens
+    End Sub
+
     Private Sub InfoToolStripMenuItem1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles InfoToolStripMenuItem1.Click
         AboutBox1.ShowDialog()
     End Sub

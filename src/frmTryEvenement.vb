@@ -9,7 +9,7 @@ Public Class frmTryEvenement
 
         LstEvenementen.Items.Clear()
         For i = 1 To 32
-            s = Format(i.ToString(), "00") + Space(2)
+            s = Format(i, "00") + Space(2)
             ' The number patterns come from resources 169 and 26, so a translation file can change
             ' the column widths.
             s = s + Space(2) + Format(frmMain.Evenementen(i).Week, ml_string(169, "00"))
