@@ -776,15 +776,15 @@ Partial Public Class frmMain
         chkTampertest.Checked = InstelSirene.Tampertest
 
     End Sub
-    Private Sub btnOpslaan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpslaan.Click
+    Private Sub btnOpslaan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpslaan.Click, Button8.Click
         ModVar.updatecustomer()
     End Sub
 
-    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click, Button5.Click
         ModVar.findcustomer(SCREENFRMMAIN, txtInstallatienummer.Text)
     End Sub
 
-    Private Sub btnNieuwInstal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNieuwInstal.Click
+    Private Sub btnNieuwInstal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNieuwInstal.Click, Button9.Click
         ModVar.findNextInstallatienummer()
     End Sub
 

@@ -55,9 +55,6 @@ Partial Public Class frmMain
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ModVar.addcustomer()
     End Sub
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ModVar.findcustomer(SCREENFRMMAIN, txtInstallatienummer.Text)
-    End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         txtInstallatienummer.Text = ModVar.findInstallatienummer(PREVCOL, CInt(txtInstallatienummer.Text))
         ModVar.findcustomer(SCREENFRMMAIN, txtInstallatienummer.Text)
@@ -65,12 +62,6 @@ Partial Public Class frmMain
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         txtInstallatienummer.Text = ModVar.findInstallatienummer(NEXTCOL, CInt(txtInstallatienummer.Text))
         ModVar.findcustomer(SCREENFRMMAIN, txtInstallatienummer.Text)
-    End Sub
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        ModVar.updatecustomer()
-    End Sub
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ModVar.findNextInstallatienummer()
     End Sub
     Private Sub TimerAlgemeen_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAlgemeen.Tick
         ' Each 'j' reloads nDeviceError to 2; without one, the third tick drives it to -1 and

@@ -64,6 +64,28 @@ Public Class RecordTests
     End Sub
 
     <Test>
+    Public Sub HiddenRecordButtonsMakeTheCallTheirTextNames()
+        Dim f As frmMain = StartMain(NewFolder())
+        SlaOp(f, 3, "Drie")
+        SlaOp(f, 7, "Zeven")
+        Dim klik As Action(Of Button) = Sub(b) GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+        klik(f.Button6)
+        Assert.That({f.Button6.Text, f.txtInstallatienummer.Text, f.txtBedrijf.Text}, [Is].EqualTo({"Prev", "3", "Drie"}))
+        klik(f.Button7)
+        Assert.That({f.Button7.Text, f.txtInstallatienummer.Text, f.txtBedrijf.Text}, [Is].EqualTo({"Next", "7", "Zeven"}))
+        klik(f.Button9)
+        Assert.That({f.Button9.Text, f.txtInstallatienummer.Text}, [Is].EqualTo({"FindFree", "1"}))
+        f.txtBedrijf.Text = "Een"
+        klik(f.Button4)
+        Assert.That(File.ReadAllText("Customer.xml"), Does.Not.Contain("Een"), "Add keeps the row in memory")
+        klik(f.Button3)
+        Assert.That(File.ReadAllText("Customer.xml"), Does.Contain("Een"), "Close writes the file")
+        f.DsBedrijf1.Clear()
+        klik(f.Button2)
+        Assert.That(f.DsBedrijf1.Tables("customer").Rows.Count, [Is].EqualTo(3), "Open reads it again")
+    End Sub
+
+    <Test>
     Public Sub FindInstallatienummerFirstNextPreviousLast()
         Dim f As frmMain = StartMain(NewFolder())
         SlaOp(f, 3, "Drie")
