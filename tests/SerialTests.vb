@@ -77,18 +77,22 @@ Public Class SerialTests
     End Sub
 
     <Test>
-    Public Sub InstallerTestCountsDownAndShowsItsResult()
+    Public Sub InstallerTestCountsDownShowsItsResultAndCanBeAskedAgain()
         Using sirene As New SireneProces()
             Dim f As frmMain = sirene.StartWithSirene()
-            f.chkGeluidsTest.Checked = True
-            f.UpDownGeluidtesttijd.Value = 1
-            f.btnInstallateurtesten.PerformClick()
-            Assert.That(f.ToolStripProgressBarCom.Maximum, [Is].EqualTo(9))
-            Assert.That(PumpUntil(Function() f.ToolStripStatusDevice.Text.StartsWith("Sirene aan het testen"), 5000))
-            Assert.That(PumpUntil(Function() Not f.ToolStripProgressBarCom.Visible AndAlso SireneProces.Geslaagd(f), 15000), "the countdown ends")
-            Assert.That(sirene.Uitvoer, Does.Contain("testen 0010, geluidtesttijd 180"))
-            Assert.That(PumpUntil(Function() f.lblGeluidsTest.Text = "actief", 5000))
-            Assert.That(f.chkGeluidsTest.Checked, [Is].False)
+            For keer As Integer = 1 To 2
+                f.chkGeluidsTest.Checked = True
+                f.UpDownGeluidtesttijd.Value = 5
+                f.btnInstallateurtesten.PerformClick()
+                Assert.That(f.ToolStripProgressBarCom.Maximum, [Is].EqualTo(17))
+                Assert.That(PumpUntil(Function() f.ToolStripStatusDevice.Text.StartsWith("Sirene aan het testen"), 5000))
+                ' The siren reports the test while it runs; then it can be asked again.
+                Assert.That(PumpUntil(Function() f.lblGeluidsTest.Text = "actief", 5000), "request " & keer & " runs")
+                Assert.That(PumpUntil(Function() Not f.ToolStripProgressBarCom.Visible AndAlso SireneProces.Geslaagd(f), 15000), "the countdown ends")
+                Assert.That(Text.RegularExpressions.Regex.Matches(sirene.Uitvoer, "testen 0010, geluidtesttijd 900").Count, [Is].EqualTo(keer))
+                Assert.That(PumpUntil(Function() f.lblGeluidsTest.Text <> "actief", 5000), "request " & keer & " is over")
+                Assert.That(f.chkGeluidsTest.Checked, [Is].False)
+            Next
         End Using
     End Sub
 

@@ -16,6 +16,8 @@ Public Module Sirene
     Private Firmware, EvenementenTeller, MaandTeller, Siemensmeting As Byte
     Private Holdoffmeting As Integer
     Private Meetwaarden(128) As Byte
+    ''' <summary>When the sound test (12) and the tamper test (13) that the siren runs are over.</summary>
+    Private TestEinde(13) As Date
     ''' <summary>Per event 1 to 32: number, action, week, day, hour, minute.</summary>
     Private Evenementen(32)() As Integer
 
@@ -96,10 +98,13 @@ Public Module Sirene
                 frame(0), frame(1) * 256 + frame(2), frame(3), frame(4), frame(5), frame(6), frame(7) * 256 + frame(8),
                 frame(9), frame(10), frame(11), frame(12), frame(13) * 256 + frame(14), frame(15), If(goed, "o", "checksum fout, !")))
             If goed Then
-                ' A requested test (bytes 10 to 13) stays reported as done until the next request.
+                ' A requested test (bytes 10 to 13) starts; a frame without it leaves a running test be.
                 For i As Integer = 1 To 16
                     If i < 10 OrElse i > 13 OrElse frame(i - 1) <> 0 Then Instelling(i) = frame(i - 1)
                 Next
+                ' The sound test runs its time at 180 units, the tamper test at 10, per second "(s)".
+                If frame(11) <> 0 Then TestEinde(12) = Date.Now.AddSeconds((frame(13) * 256 + frame(14)) / 180)
+                If frame(12) <> 0 Then TestEinde(13) = Date.Now.AddSeconds(frame(15) / 10)
                 poort.Zend("o")
                 Return
             End If
@@ -123,13 +128,22 @@ Public Module Sirene
         Return t
     End Function
 
-    ''' <summary>Table2: counters and firmware, the settings at bytes 9 to 24, then the measurements.</summary>
+    ''' <summary>
+    ''' Table2: counters and firmware, the settings at bytes 9 to 24, then the measurements. A test
+    ''' is reported (bytes 18 to 21 with the length byte) while it runs: the sound and tamper tests
+    ''' until their time is over, the two measurements in this one report.
+    ''' </summary>
     Private Function Tabel2() As Byte()
         Dim t(29) As Byte
         t(4) = EvenementenTeller
         t(5) = MaandTeller
         t(7) = Firmware
+        For i As Integer = 12 To 13
+            If Date.Now >= TestEinde(i) Then Instelling(i) = 0
+        Next
         Array.Copy(Instelling, 1, t, 8, 16)
+        Instelling(10) = 0
+        Instelling(11) = 0
         t(24) = Siemensmeting
         t(25) = CByte(Holdoffmeting >> 8)
         t(26) = CByte(Holdoffmeting And 255)
