@@ -18,10 +18,7 @@ Public Class frmLogin
         Me.Close()
     End Sub
 
-    Public Sub New()
-        ' This call is required by the Windows Form Designer.
-        InitializeComponent()
-
+    Private Sub frmLogin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ml_UpdateControls()
     End Sub
 

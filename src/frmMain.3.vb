@@ -253,6 +253,10 @@ Partial Public Class frmMain
         ml_UpdateCurrentCmd()
         ml_UpdateCurrentControls()
         visualLanguage()
+        ' The events list and the port status are only redrawn on a change; both are forced here.
+        If LstEvenementen.Items.Count > 0 Then visualEvenement(True)
+        ToolStripStatusCom.BackColor = Color.Empty
+        visualComStatus()
 
         cmbSireneToon.SelectedIndex = toon
         cmbPolariteit.SelectedIndex = polariteit
@@ -298,6 +302,7 @@ Partial Public Class frmMain
 		' close serial port when it is open
 		If SerialPort.IsOpen = True Then
 			StopSerial()
+			visualComStatus()
 			Exit Sub
 		End If
 		
@@ -377,12 +382,13 @@ VOUT:
     End Sub
 
     ''' <summary>
-    ''' Checked, the events list takes the place of the Batterijmeetwaarde list (VisualPositieLeft)
-    ''' and that list the place of the events (VisualPositieRight); unchecked puts them back. Each
-    ''' header panel moves with its list.
+    ''' Checked, the two lists swap within the same space: the Batterijmeetwaarde list starts where
+    ''' the events list started (VisualPositieRight), and the events list ends where that list ended
+    ''' (VisualPositieLeft plus its width), so the gap stays; unchecked puts them back. Each header
+    ''' panel moves with its list.
     ''' </summary>
     Private Sub chkBoxVisualEvenement_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBoxVisualEvenement.CheckedChanged
-        Dim evenementen As Integer = If(chkBoxVisualEvenement.Checked, VisualPositieLeft, VisualPositieRight)
+        Dim evenementen As Integer = If(chkBoxVisualEvenement.Checked, VisualPositieLeft + lstSiemenswaarde.Width - LstEvenementen.Width, VisualPositieRight)
         Dim siemens As Integer = If(chkBoxVisualEvenement.Checked, VisualPositieRight, VisualPositieLeft)
         TableLayoutEvenementen.Left += evenementen - LstEvenementen.Left
         TableLayoutPanel3.Left += evenementen - LstEvenementen.Left

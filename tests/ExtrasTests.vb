@@ -8,7 +8,10 @@ Public Class ExtrasTests
         Dim evenementen As Integer = f.LstEvenementen.Left, siemens As Integer = f.lstSiemenswaarde.Left
         Dim kop As Integer = f.TableLayoutSiemenswaarde.Left - siemens
         f.chkBoxVisualEvenement.Checked = True
-        Assert.That({f.LstEvenementen.Left, f.lstSiemenswaarde.Left, f.TableLayoutSiemenswaarde.Left - f.lstSiemenswaarde.Left}, [Is].EqualTo({siemens, evenementen, kop}))
+        Assert.That({f.lstSiemenswaarde.Left, f.TableLayoutSiemenswaarde.Left - f.lstSiemenswaarde.Left}, [Is].EqualTo({evenementen, kop}))
+        Assert.That(f.LstEvenementen.Right, [Is].EqualTo(siemens + f.lstSiemenswaarde.Width), "the events list ends where the other list ended")
+        Assert.That(f.LstEvenementen.Left, [Is].GreaterThan(f.lstSiemenswaarde.Right))
+        Assert.That(f.LstEvenementen.Right, [Is].LessThanOrEqualTo(f.ClientSize.Width))
         f.chkBoxVisualEvenement.Checked = False
         Assert.That({f.LstEvenementen.Left, f.lstSiemenswaarde.Left, f.TableLayoutSiemenswaarde.Left - f.lstSiemenswaarde.Left}, [Is].EqualTo({evenementen, siemens, kop}))
     End Sub
@@ -46,6 +49,8 @@ Public Class ExtrasTests
         Assert.That(venster.Visible)
         Assert.That(lijst.Items.Count, [Is].EqualTo(32))
         Assert.That(lijst.Items(1), Does.Match("^02    07    1    01    01    tamper +actief"))
+        Dim koppen As TableLayoutPanel = venster.TableLayoutEvenementen
+        Assert.That(Enumerable.Range(0, 5).Select(Function(k) koppen.GetControlFromPosition(k, 0).Text), [Is].EqualTo({"Week", "Dag", "Uur", "Min", "Evenement"}))
         venster.Close()
     End Sub
 

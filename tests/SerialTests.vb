@@ -28,13 +28,18 @@ Public Class SerialTests
 
     <Test>
     Public Sub ComPoortOpenenAndSluitenShowThePortState()
+        Dim f As frmMain
         Using sirene As New SireneProces()
-            Dim f As frmMain = sirene.StartWithSirene()
+            f = sirene.StartWithSirene()
             Assert.That(f.ToolStripStatusCom.Text.Trim(), [Is].EqualTo("ComPoort is geopend"))
-            f.OpenenToolStripMenuItem.PerformClick()
-            Assert.That(f.SerialPort.IsOpen, [Is].False)
-            Assert.That(PumpUntil(Function() f.ToolStripStatusCom.Text.Trim() = "ComPoort is gesloten", 2000))
-            Assert.That(f.OpenenToolStripMenuItem.Text, [Is].EqualTo("ComPoort Openen"))
+        End Using
+        ' Closed while the siren does not answer.
+        Assert.That(PumpUntil(Function() f.ToolStripStatusDevice.Text.StartsWith("Verbinding met de sirene is niet geslaagd"), 10000))
+        f.OpenenToolStripMenuItem.PerformClick()
+        Assert.That(f.SerialPort.IsOpen, [Is].False)
+        Assert.That(f.ToolStripStatusCom.Text.Trim(), [Is].EqualTo("ComPoort is gesloten"))
+        Assert.That(f.OpenenToolStripMenuItem.Text, [Is].EqualTo("ComPoort Openen"))
+        Using sirene As New SireneProces()
             f.OpenenToolStripMenuItem.PerformClick()
             Assert.That(f.ToolStripStatusCom.Text.Trim(), [Is].EqualTo("ComPoort is geopend"))
             Assert.That(f.OpenenToolStripMenuItem.Text, [Is].EqualTo("ComPoort Sluiten"))
