@@ -32,8 +32,8 @@ Module ModVar
         Dim reader As XmlTextReader
         Dim strtag As String
 
-        ' Any error jumps to Err_Sub, which resumes at the next statement, so an unreadable file
-        ' leaves the default values in place.
+        ' Any error jumps to Err_Sub, which ends the load, so an unreadable file leaves the default
+        ' values in place.
         On Error GoTo Err_Sub
 
         ' Writes the current defaults (COM1, language "0") so the reader below always has a file
@@ -66,7 +66,8 @@ Module ModVar
 
         Exit Sub
 Err_Sub:
-        Resume Next
+        ' Resuming would call a failing Read again and again.
+        If Not reader Is Nothing Then reader.Close()
     End Sub
 
     ''' <summary>
@@ -203,8 +204,8 @@ Err_Sub:
 
     Public Sub updatecustomer()
 
-        ' Any failing statement is skipped. A failure inside addcustomer, such as a non-numeric
-        ' installation number, ends that add before Rows.Add but still runs saveCustomerXML.
+        ' Any failing statement is skipped. A failure, such as an empty installation number in
+        ' addcustomer, is shown, and the file is then not written.
         On Error Resume Next
 
         ' Doubling single quotes keeps the typed number a single literal in the filter expression.
@@ -214,6 +215,7 @@ Err_Sub:
         If newsRows.Length = 0 Then
             'Nieuwe klant toevoegen
             addcustomer()
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OkOnly, ml_string(307, "Klantengegevens")) : Exit Sub
             saveCustomerXML()
 
         Else
@@ -267,6 +269,7 @@ Err_Sub:
             ' either way.
             newsRows(0).AcceptChanges()
 
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OkOnly, ml_string(307, "Klantengegevens")) : Exit Sub
             saveCustomerXML()
 
         End If
@@ -279,7 +282,8 @@ Err_Sub:
     ''' </summary>
     Public Sub findcustomer(ByVal view As Integer, ByVal installatienummer As String)
         Dim foundRows() As DataRow
-        Dim iVaste As Integer
+        ' Stays -1, an empty type label, when the stored firmware is no number.
+        Dim iVaste As Integer = -1
 
         On Error Resume Next
 
@@ -290,6 +294,7 @@ Err_Sub:
         frmMain.strMin = ""
         frmMain.strNrEvenement = ""
         frmMain.strSiemens = ""
+        frmMain.strActieEvenement = ""
 
         foundRows = frmMain.DsBedrijf1.Tables("customer").Select("InstallatieNummer='" & Replace(installatienummer, "'", "''") & "'")
 

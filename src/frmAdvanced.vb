@@ -121,14 +121,15 @@ Public Class frmAdvanced
         frmMain.InstelSirene.Batterijfoutdectectie = cmbBatterijfoutdetectie.SelectedIndex
         frmMain.InstelSirene.Batterijtestfrequentie = cmbBatterijtestfrequentie.SelectedIndex + 1
 
-        ' For example, Negatief with cmbGebalanceerd at index 1 stores 5.
+        ' For example, Negatief with cmbGebalanceerd at index 1 stores 5. With no polarity
+        ' selected (an unknown stored code) the stored code is kept.
         If cmbPolariteit.SelectedIndex = 0 Then
             If frmMain.cmbGebalanceerd.SelectedIndex = 0 Then
                 frmMain.InstelSirene.Polariteit = 1
             Else
                 frmMain.InstelSirene.Polariteit = 2
             End If
-        Else
+        ElseIf cmbPolariteit.SelectedIndex = 1 Then
             If frmMain.cmbGebalanceerd.SelectedIndex = 0 Then
                 frmMain.InstelSirene.Polariteit = 4
             Else

@@ -9,7 +9,7 @@ Public Class frmEigenschappen
     Private nWaitCounter As Integer
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        strComPort = lstPorts.Items(lstPorts.SelectedIndex).ToString
+        If lstPorts.SelectedIndex <> -1 Then strComPort = lstPorts.Items(lstPorts.SelectedIndex).ToString
         SaveXML()
         frmMain.visualLanguage()
         Me.DialogResult = Windows.Forms.DialogResult.OK

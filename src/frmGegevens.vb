@@ -130,8 +130,8 @@ Public Class frmGegevens
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
 
         ' The "00000" mask allows at most five digits, so the highest number that can be entered
-        ' is 99999.
-        ngegevenscount = CInt(txtInstallatienummer.Text)
+        ' is 99999. An empty box searches for 0.
+        ngegevenscount = Val(txtInstallatienummer.Text)
         findcustomer(2, ngegevenscount)
         visualevenement()
         txtInstallatienummer.Text = ngegevenscount
@@ -292,7 +292,7 @@ errhdl:
                 If i < MAXEVENEMENT Then
                     ' A negative gap is shown as dashes of the same widths, so the columns stay
                     ' aligned.
-                    If tryGegEvenementen(i + 1).Week < 0 Or tryGegEvenementen(i + 1).Week < 0 Or tryGegEvenementen(i + 1).Uur < 0 Or tryGegEvenementen(i + 1).Min < 0 Then
+                    If tryGegEvenementen(i + 1).Week < 0 Or tryGegEvenementen(i + 1).Dag < 0 Or tryGegEvenementen(i + 1).Uur < 0 Or tryGegEvenementen(i + 1).Min < 0 Then
                         strbuf = ""
                         strbuf = strbuf & Space(2) & "--"
                         strbuf = strbuf & Space(4) & "-"

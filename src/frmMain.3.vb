@@ -273,7 +273,7 @@ Partial Public Class frmMain
 		Dim Lentxt As String
         If (bStatusCom = True) Then
             OpenenToolStripMenuItem.Text = ml_string(161, "ComPoort Sluiten")
-            StatusCom.Text = strComPort & ml_string(162, " is gesloten")
+            StatusCom.Text = strComPort & ml_string(164, " is geopend")
             ' The icon and text are only rewritten when the colour shows a change of state, so
             ' repeated calls do no extra work.
             If ToolStripStatusCom.BackColor <> Color.Green Then
@@ -285,7 +285,7 @@ Partial Public Class frmMain
             End If
 		Else
             OpenenToolStripMenuItem.Text = ml_string(65, "ComPoort Openen")
-            StatusCom.Text = strComPort & ml_string(164, " is geopend")
+            StatusCom.Text = strComPort & ml_string(162, " is gesloten")
             If ToolStripStatusCom.BackColor <> Color.Red Then
                 ToolStripStatusCom.Image = ImageList.Images.Item(1)
                 Lentxt = ml_string(165, "ComPoort is gesloten")
@@ -336,35 +336,35 @@ VOUT:
         ' matches no case, and then no help opens.
         Select Case strLang
             Case "0"
-                Help.ShowHelp(Me, "rendavan.nl.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.nl.chm", HelpNavigator.TableOfContents)
             Case "1"
-                Help.ShowHelp(Me, "rendavan.fr.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.fr.chm", HelpNavigator.TableOfContents)
             Case "2"
-                Help.ShowHelp(Me, "rendavan.en.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.en.chm", HelpNavigator.TableOfContents)
             Case "3"
-                Help.ShowHelp(Me, "rendavan.es.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.es.chm", HelpNavigator.TableOfContents)
             Case "4"
-                Help.ShowHelp(Me, "rendavan.cz.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.cz.chm", HelpNavigator.TableOfContents)
             Case "5"
-                Help.ShowHelp(Me, "rendavan.ge.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.ge.chm", HelpNavigator.TableOfContents)
             Case "6"
-                Help.ShowHelp(Me, "rendavan.gr.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.gr.chm", HelpNavigator.TableOfContents)
             Case "7"
-                Help.ShowHelp(Me, "rendavan.hu.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.hu.chm", HelpNavigator.TableOfContents)
             Case "8"
-                Help.ShowHelp(Me, "rendavan.sw.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.sw.chm", HelpNavigator.TableOfContents)
             Case "9"
-                Help.ShowHelp(Me, "rendavan.it.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.it.chm", HelpNavigator.TableOfContents)
             Case "10"
-                Help.ShowHelp(Me, "rendavan.no.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.no.chm", HelpNavigator.TableOfContents)
             Case "11"
-                Help.ShowHelp(Me, "rendavan.fi.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.fi.chm", HelpNavigator.TableOfContents)
             Case "12"
-                Help.ShowHelp(Me, "rendavan.de.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.de.chm", HelpNavigator.TableOfContents)
             Case "13"
-                Help.ShowHelp(Me, "rendavan.pl.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.pl.chm", HelpNavigator.TableOfContents)
             Case "14"
-                Help.ShowHelp(Me, "rendavan.po.chm", HelpNavigator.TopicId)
+                Help.ShowHelp(Me, "rendavan.po.chm", HelpNavigator.TableOfContents)
         End Select
     End Sub
 

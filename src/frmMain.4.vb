@@ -494,9 +494,9 @@ Partial Public Class frmMain
             For i As Integer = 1 To MAXEVENEMENT
                 Dim str As String
                 If i < MAXEVENEMENT Then
-                    ' A negative week, hour or minute shows dashes in the same column widths as
+                    ' A negative week, day, hour or minute shows dashes in the same column widths as
                     ' the number row.
-                    If (TryEvenementen(i + 1).Week < 0 Or TryEvenementen(i + 1).Week < 0 Or TryEvenementen(i + 1).Uur < 0 Or TryEvenementen(i + 1).Min < 0) Then
+                    If (TryEvenementen(i + 1).Week < 0 Or TryEvenementen(i + 1).Dag < 0 Or TryEvenementen(i + 1).Uur < 0 Or TryEvenementen(i + 1).Min < 0) Then
                         str = ""
                         str = str & Space(2) & "--"
                         str = str & Space(4) & "-"
@@ -550,13 +550,6 @@ Partial Public Class frmMain
         Next
     End Sub
     Public Sub GetEvenementen()
-        strweek = ""
-        strDag = ""
-        strUur = ""
-        strMin = ""
-        strNrEvenement = ""
-        strSiemens = ""
-
         Dim cnt2 As Integer = 1
         ' Reads two characters per event at positions 1, 3, 5 and so on, the layout
         ' SaveEvenementen writes for these fields.
@@ -566,14 +559,16 @@ Partial Public Class frmMain
             Evenementen(i).Uur = CInt(Mid(strUur, cnt2, 2))
             Evenementen(i).Min = CInt(Mid(strMin, cnt2, 2))
             Evenementen(i).NrEvenement = CInt(Mid(strNrEvenement, cnt2, 2))
+            Evenementen(i).ActieEvenement = CInt(Mid(strActieEvenement, cnt2, 2))
 
             cnt2 = cnt2 + 2
 
         Next
         cnt2 = 1
+        ' Conductance values take four characters each, as SaveEvenementen writes them.
         For i As Integer = 2 To MAXSIEMENSWAARDE
-            SiemensWaarde(i) = CInt(Mid(strSiemens, cnt2, 2))
-            cnt2 = cnt2 + 2
+            SiemensWaarde(i) = CInt(Mid(strSiemens, cnt2, 4))
+            cnt2 = cnt2 + 4
         Next
     End Sub
     Public Function visualEvenement(ByVal nrEvenement As Integer, ByVal nrActieEvenement As Integer) As String
@@ -742,7 +737,7 @@ Partial Public Class frmMain
                 InstelSirene.Polariteit = 2 '" positief / balancering"
             End If
 
-        Else
+        ElseIf cmbPolariteit.SelectedIndex = 1 Then
             If cmbGebalanceerd.SelectedIndex = 0 Then
                 InstelSirene.Polariteit = 4 '" negatief / geen balancering"
             Else
@@ -790,10 +785,10 @@ Partial Public Class frmMain
 
     Private Sub btnSirenProgrammatie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSirenProgrammatie.Click
         ' The accepted range is 1 to 65535, the largest unsigned 16-bit value. The checks run
-        ' before sendParSirene, which converts the same text.
-        If (CInt(txtInstallatienummer.Text) > 65535) Then
+        ' before sendParSirene, which converts the same text. An empty box counts as 0.
+        If (Val(txtInstallatienummer.Text) > 65535) Then
             MsgBox(ml_string(140, "Installatienummer is te groot (max. 65535"))
-        ElseIf CInt(txtInstallatienummer.Text) < 1 Then
+        ElseIf Val(txtInstallatienummer.Text) < 1 Then
             MsgBox(ml_string(172, "Installatienummer is te klein (min. 1"))
 
         Else

@@ -38,6 +38,27 @@ Public Class RecordTests
             f.txtGemeente.Text = "Brugge"
             f.btnOpslaan.PerformClick()
             Assert.That(File.ReadAllText("Customer.xml"), Does.Contain("Brugge").And.Not.Contain("Gent"))
+
+            ' The stored event strings load back into the event and measurement arrays.
+            Dim opgeslagen As String() = {frmMain.strweek, frmMain.strActieEvenement, frmMain.strSiemens}
+            f.GetEvenementen()
+            Assert.That({String.Concat(f.Evenementen.Skip(1).Select(Function(e) Format(e.Week, "00"))),
+                         String.Concat(f.Evenementen.Skip(1).Select(Function(e) Format(e.ActieEvenement, "00"))),
+                         String.Concat(f.SiemensWaarde.Skip(2).Select(Function(w) Format(w, "0000")))}, [Is].EqualTo(opgeslagen))
+
+            ' A number with no record takes none of the events shown before.
+            f.txtInstallatienummer.Text = "301"
+            f.btnSearch.PerformClick()
+            f.btnOpslaan.PerformClick()
+            rij = XDocument.Load("Customer.xml").Root.Elements().Single(Function(r) r.Element("{http://tempuri.org/dsBedrijf.xsd}Installatienummer").Value = "301")
+            Assert.That(CStr(rij.Element("{http://tempuri.org/dsBedrijf.xsd}ActieEvenement")), [Is].Null.Or.Empty)
+
+            ' With no number, Opslaan says so.
+            Dim melding As String = Nothing
+            OnDialog(Sub(d) melding = MessageText(d))
+            f.txtInstallatienummer.Text = ""
+            f.btnOpslaan.PerformClick()
+            Assert.That(melding, [Is].Not.Null.And.Not.Empty)
         End Using
     End Sub
 
@@ -58,9 +79,12 @@ Public Class RecordTests
                      g.txtInstallatienummer.Text = "12"
                      g.btnSearch.PerformClick()
                      gezien.Add(g.txtBedrijf.Text & " " & g.lblParInstallatienummer.Text)
+                     g.txtInstallatienummer.Text = ""
+                     g.btnSearch.PerformClick()
+                     gezien.Add(g.txtBedrijf.Text & " " & g.txtInstallatienummer.Text)
                  End Sub)
         f.GegevensToolStripMenuItem.PerformClick()
-        Assert.That(String.Join(",", gezien), [Is].EqualTo("Drie,Zeven,Twaalf,Zeven,Drie,Twaalf 12"))
+        Assert.That(String.Join(",", gezien), [Is].EqualTo("Drie,Zeven,Twaalf,Zeven,Drie,Twaalf 12, 0"))
     End Sub
 
     <Test>
@@ -111,5 +135,11 @@ Public Class RecordTests
         f.cmbGebalanceerd.SelectedIndex = 1
         f.btnSirenProgrammatie.PerformClick()
         Assert.That(meldingen.Single(), Does.StartWith("Waarschuwing!" & vbCrLf & "Indien 'tamper bij kabelbreuk' actief gezet wordt"))
+
+        ' An empty number is refused with a message.
+        f.txtInstallatienummer.Text = ""
+        OnDialog(Sub(d) meldingen.Add(MessageText(d)))
+        f.btnSirenProgrammatie.PerformClick()
+        Assert.That(meldingen.Last(), [Is].EqualTo("Installatienummer is te klein (min. 1"))
     End Sub
 End Class

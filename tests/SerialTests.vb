@@ -32,6 +32,7 @@ Public Class SerialTests
         Using sirene As New SireneProces()
             f = sirene.StartWithSirene()
             Assert.That(f.ToolStripStatusCom.Text.Trim(), [Is].EqualTo("ComPoort is geopend"))
+            Assert.That(f.StatusCom.Text, [Is].EqualTo(SireneProces.Poort & " is geopend"))
         End Using
         ' Closed while the siren does not answer.
         Assert.That(PumpUntil(Function() f.ToolStripStatusDevice.Text.StartsWith("Verbinding met de sirene is niet geslaagd"), 10000))
@@ -39,6 +40,7 @@ Public Class SerialTests
         Assert.That(f.SerialPort.IsOpen, [Is].False)
         Assert.That(f.ToolStripStatusCom.Text.Trim(), [Is].EqualTo("ComPoort is gesloten"))
         Assert.That(f.OpenenToolStripMenuItem.Text, [Is].EqualTo("ComPoort Openen"))
+        Assert.That(f.StatusCom.Text, [Is].EqualTo(SireneProces.Poort & " is gesloten"))
         Using sirene As New SireneProces()
             f.OpenenToolStripMenuItem.PerformClick()
             Assert.That(f.ToolStripStatusCom.Text.Trim(), [Is].EqualTo("ComPoort is geopend"))
@@ -52,6 +54,10 @@ Public Class SerialTests
         Using sirene As New SireneProces()
             Dim folder As String = NewFolder()
             Dim f As frmMain = StartMain(folder)
+            ' OK with no port chosen (the saved COM1 is not listed) keeps the saved port.
+            OnDialog(Sub(d) DirectCast(d, frmEigenschappen).OK_Button.PerformClick())
+            f.EigenschappenToolStripMenuItem.PerformClick()
+            Assert.That(File.ReadAllText(Path.Combine(folder, "Intelli.xml")), Does.Contain("<COMPORT>COM1</COMPORT>"))
             Dim gevonden As String = Nothing
             OnDialog(Sub(d)
                          Dim e As frmEigenschappen = DirectCast(d, frmEigenschappen)
@@ -119,6 +125,24 @@ Public Class SerialTests
             Assert.That(waarschuwing, Does.StartWith("Waarschuwing !"))
             Assert.That(PumpUntil(Function() sirene.Uitvoer.Contains("fout/remote 11"), 10000))
             Assert.That(PumpUntil(Function() f.lblRemoteTest.Text = "actief, protocol1", 5000))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AnUnknownPolarityIsSentBackAsItWas()
+        Using sirene As New SireneProces(SireneProces.Toestand.Replace("polariteit = 1", "polariteit = 3"))
+            Dim f As frmMain = sirene.StartWithSirene()
+            OnDialog(Sub(d)
+                         Dim a As frmAdvanced = DirectCast(d, frmAdvanced)
+                         a.cmbBatterijfoutdetectie.SelectedIndex = 1
+                         a.btnInstallateurtesten.PerformClick()
+                     End Sub)
+            f.GeavanceerdToolStripMenuItem.PerformClick()
+            Assert.That(PumpUntil(Function() sirene.Uitvoer.Contains("fout/remote 10"), 10000))
+            f.UpDownSirentijd.Value = 6
+            f.btnSirenProgrammatie.PerformClick()
+            Assert.That(PumpUntil(Function() sirene.Uitvoer.Contains("sirenetijd 65500"), 10000))
+            Assert.That(sirene.Uitvoer, Does.Contain("polariteit 3").And.Not.Match("polariteit [^3]"))
         End Using
     End Sub
 End Class

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Runs the siren stand-in (stubs/Sirene) at Poort with the state below, and keeps what it prints.
+''' Runs the siren stand-in (stubs/Sirene) at Poort with the state below (or the one given), and keeps what it prints.
 ''' StartWithSirene starts frmMain with COMPORT pointing at it and waits for the first good read.
 ''' </summary>
 Public Class SireneProces
@@ -17,9 +17,9 @@ Public Class SireneProces
     Private ReadOnly proces As Diagnostics.Process
     Private ReadOnly gelezen As New Text.StringBuilder()
 
-    Public Sub New()
+    Public Sub New(Optional ByVal begintoestand As String = Toestand)
         Dim bestand As String = Path.Combine(Path.GetTempPath(), "sirene-test.txt")
-        File.WriteAllText(bestand, Toestand)
+        File.WriteAllText(bestand, begintoestand)
         proces = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("mono",
             """" & Path.Combine(AppFolder, "Sirene.exe") & """ " & Poort & " """ & bestand & """") With {
             .UseShellExecute = False, .RedirectStandardOutput = True})
