@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Stand-in for the alarm siren (stubs/, not part of RendaVan). It plays the siren's side of the
-''' serial exchange that frmMain.5.vb expects (ReceiveSerial, TransmitSerial, ProcessRxTable) on a
-''' pseudo-terminal linked at the path given, so that the program's own serial code runs on it.
+''' serial exchange that frmMain.Communicatie.vb expects (ReceiveSerial, TransmitSerial,
+''' ProcessRxTable) on a pseudo-terminal linked at the path given, so that the program's own serial
+''' code runs on it.
 ''' Written from the program's side of the protocol alone; its first state comes from a file.
 ''' Usage: mono Sirene.exe /dev/ttyUSB0 sirene.txt
 ''' </summary>
