@@ -210,64 +210,64 @@ Err_Sub:
 
         ' Doubling single quotes keeps the typed number a single literal in the filter expression.
         ' Only the first match is updated.
-        Dim newsRows() As DataRow = frmMain.DsBedrijf1.Tables("customer").Select("InstallatieNummer='" & Replace(frmMain.txtInstallatienummer.Text, "'", "''") & "'")
+        Dim foundRows() As DataRow = frmMain.DsBedrijf1.Tables("customer").Select("InstallatieNummer='" & Replace(frmMain.txtInstallatienummer.Text, "'", "''") & "'")
 
-        If newsRows.Length = 0 Then
+        If foundRows.Length = 0 Then
             'Nieuwe klant toevoegen
             addcustomer()
             If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OkOnly, ml_string(307, "Klantengegevens")) : Exit Sub
             saveCustomerXML()
 
         Else
-            newsRows(0).Item("Bedrijf") = frmMain.txtBedrijf.Text
-            newsRows(0).Item("Contactpersoon") = frmMain.txtContactpersoon.Text
-            newsRows(0).Item("Straat") = frmMain.txtStraat.Text
-            newsRows(0).Item("PostCode") = frmMain.txtPostcode.Text
-            newsRows(0).Item("Technieker") = frmMain.txtOnderhoudstechnieker.Text
-            newsRows(0).Item("Referentie") = frmMain.txtReferentie.Text
-            newsRows(0).Item("Nummer") = frmMain.txtNummer.Text
-            newsRows(0).Item("Gemeente") = frmMain.txtGemeente.Text
-            newsRows(0).Item("DatumOnderhoud") = frmMain.txtDatumOnderhoud.Text
-            newsRows(0).Item("Referentienummer") = frmMain.txtReferentienummer.Text
+            foundRows(0).Item("Bedrijf") = frmMain.txtBedrijf.Text
+            foundRows(0).Item("Contactpersoon") = frmMain.txtContactpersoon.Text
+            foundRows(0).Item("Straat") = frmMain.txtStraat.Text
+            foundRows(0).Item("PostCode") = frmMain.txtPostcode.Text
+            foundRows(0).Item("Technieker") = frmMain.txtOnderhoudstechnieker.Text
+            foundRows(0).Item("Referentie") = frmMain.txtReferentie.Text
+            foundRows(0).Item("Nummer") = frmMain.txtNummer.Text
+            foundRows(0).Item("Gemeente") = frmMain.txtGemeente.Text
+            foundRows(0).Item("DatumOnderhoud") = frmMain.txtDatumOnderhoud.Text
+            foundRows(0).Item("Referentienummer") = frmMain.txtReferentienummer.Text
 
-            newsRows(0).Item("Evenementen") = ""
-            newsRows(0).Item("BatterijMeetWaarde") = ""
+            foundRows(0).Item("Evenementen") = ""
+            foundRows(0).Item("BatterijMeetWaarde") = ""
 
 
-            newsRows(0).Item("Programmatie") = ""
-            newsRows(0).Item("Sirenetijd") = frmMain.lblParSirenetijd.Text
-            newsRows(0).Item("Sirenetoon") = frmMain.lblParSirenetoon.Text
-            newsRows(0).Item("Polariteit") = frmMain.lblParPolariteit.Text
-            newsRows(0).Item("Batterijtest") = frmMain.lblParBatterijtest.Text
-            newsRows(0).Item("Batterijfoutdetectie") = ""
-            newsRows(0).Item("Remotestactiveren") = ""
-            newsRows(0).Item("Batterijtestfrequentie") = frmMain.lblBatterijtestfrequentie.Text
+            foundRows(0).Item("Programmatie") = ""
+            foundRows(0).Item("Sirenetijd") = frmMain.lblParSirenetijd.Text
+            foundRows(0).Item("Sirenetoon") = frmMain.lblParSirenetoon.Text
+            foundRows(0).Item("Polariteit") = frmMain.lblParPolariteit.Text
+            foundRows(0).Item("Batterijtest") = frmMain.lblParBatterijtest.Text
+            foundRows(0).Item("Batterijfoutdetectie") = ""
+            foundRows(0).Item("Remotestactiveren") = ""
+            foundRows(0).Item("Batterijtestfrequentie") = frmMain.lblBatterijtestfrequentie.Text
             ' These four values come from IngesteldSirene here, while addcustomer takes them from
             ' the matching labels.
-            newsRows(0).Item("Siemensmeting") = frmMain.IngesteldSirene.Siemensmeting
-            newsRows(0).Item("Holdoffmeting") = frmMain.IngesteldSirene.Holdoffmeting
-            newsRows(0).Item("Geluidstest") = frmMain.IngesteldSirene.Geluidstest
-            newsRows(0).Item("Tampertest") = frmMain.IngesteldSirene.Tampertest
-            newsRows(0).Item("Geluidtesttijd") = frmMain.lblGeluidtesttijd.Text
-            newsRows(0).Item("Tampertesttijd") = frmMain.lblTampertesttijd.Text
-            newsRows(0).Item("Firmware") = frmMain.lblFirmWareVersie.Text
-            newsRows(0).Item("Gebalanceerd") = frmMain.lblParGebalanceerd.Text
-            newsRows(0).Item("ShowPolariteit") = ""
-            newsRows(0).Item("ShowTriggerPolariteit") = ""
-            newsRows(0).Item("BatterijMaandTeller") = ""
-            newsRows(0).Item("Evenmententeller") = ""
+            foundRows(0).Item("Siemensmeting") = frmMain.IngesteldSirene.Siemensmeting
+            foundRows(0).Item("Holdoffmeting") = frmMain.IngesteldSirene.Holdoffmeting
+            foundRows(0).Item("Geluidstest") = frmMain.IngesteldSirene.Geluidstest
+            foundRows(0).Item("Tampertest") = frmMain.IngesteldSirene.Tampertest
+            foundRows(0).Item("Geluidtesttijd") = frmMain.lblGeluidtesttijd.Text
+            foundRows(0).Item("Tampertesttijd") = frmMain.lblTampertesttijd.Text
+            foundRows(0).Item("Firmware") = frmMain.lblFirmWareVersie.Text
+            foundRows(0).Item("Gebalanceerd") = frmMain.lblParGebalanceerd.Text
+            foundRows(0).Item("ShowPolariteit") = ""
+            foundRows(0).Item("ShowTriggerPolariteit") = ""
+            foundRows(0).Item("BatterijMaandTeller") = ""
+            foundRows(0).Item("Evenmententeller") = ""
 
-            newsRows(0).Item("EvenementWeek") = frmMain.strweek
-            newsRows(0).Item("EvenementDag") = frmMain.strDag
-            newsRows(0).Item("EvenementUur") = frmMain.strUur
-            newsRows(0).Item("EvenementMin") = frmMain.strMin
-            newsRows(0).Item("EvenementNr") = frmMain.strNrEvenement
-            newsRows(0).Item("EvenementSiemens") = frmMain.strSiemens
-            newsRows(0).Item("ActieEvenement") = frmMain.strActieEvenement
+            foundRows(0).Item("EvenementWeek") = frmMain.strweek
+            foundRows(0).Item("EvenementDag") = frmMain.strDag
+            foundRows(0).Item("EvenementUur") = frmMain.strUur
+            foundRows(0).Item("EvenementMin") = frmMain.strMin
+            foundRows(0).Item("EvenementNr") = frmMain.strNrEvenement
+            foundRows(0).Item("EvenementSiemens") = frmMain.strSiemens
+            foundRows(0).Item("ActieEvenement") = frmMain.strActieEvenement
 
             ' AcceptChanges only resets the row state. WriteXml below writes the current values
             ' either way.
-            newsRows(0).AcceptChanges()
+            foundRows(0).AcceptChanges()
 
             If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.OkOnly, ml_string(307, "Klantengegevens")) : Exit Sub
             saveCustomerXML()

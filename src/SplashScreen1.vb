@@ -1,5 +1,5 @@
 ''' <summary>
-''' Start-up screen with the product name and version from the assembly. Mainfrm_Load shows it
+''' Start-up screen with the product name and version from the assembly. frmMain_Load shows it
 ''' with ShowDialog, and SplashTimer closes it by itself.
 ''' </summary>
 Public NotInheritable Class SplashScreen1

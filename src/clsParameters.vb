@@ -15,10 +15,10 @@ Public Class clsParameters
     Private m_Polariteit As Integer = 5
 
     Private m_Batterijtest As Boolean
-    Private m_Batterijfoutdectectie As Integer
+    Private m_Batterijfoutdetectie As Integer
 
     Private m_installatienummer As Integer = 1
-    Private m_Remotestactiveren As Integer = 0
+    Private m_RemoteTestActiveren As Integer = 0
     Private m_batterijtestfrequentie As Integer = 4
     Private m_Siemensmeting As Integer
 
@@ -87,12 +87,12 @@ Public Class clsParameters
             m_installatienummer = Value
         End Set
     End Property
-    Property Batterijfoutdectectie() As Integer
+    Property Batterijfoutdetectie() As Integer
         Get
-            Return m_Batterijfoutdectectie
+            Return m_Batterijfoutdetectie
         End Get
         Set(ByVal Value As Integer)
-            m_Batterijfoutdectectie = Value
+            m_Batterijfoutdetectie = Value
         End Set
     End Property
     Property Siemensmeting() As Integer
@@ -163,10 +163,10 @@ Public Class clsParameters
     End Property
     Property RemoteTestActiveren() As Integer
         Get
-            Return m_Remotestactiveren
+            Return m_RemoteTestActiveren
         End Get
         Set(ByVal Value As Integer)
-            m_Remotestactiveren = Value
+            m_RemoteTestActiveren = Value
         End Set
     End Property
     Property ShowPolariteit() As Boolean
@@ -226,7 +226,7 @@ Public Class clsParameters
             Result(4) = ChrW(0)
         End If
         Result(5) = ChrW(1)
-        Result(6) = Convert.ToChar(m_Remotestactiveren)
+        Result(6) = Convert.ToChar(m_RemoteTestActiveren)
         ' With the assignments below, the result is Chr(20), Chr(1), Chr(2), fifteen times Chr(3),
         ' then three Chr(0).
         Result(0) = ChrW(20)

@@ -48,11 +48,11 @@ Public Class frmAdvanced
 
 
         ' Setting SelectedIndex outside -1 to Count-1 throws. RemoteTestActiveren must be 0 to 2
-        ' and Batterijfoutdectectie 0 or 1.
+        ' and Batterijfoutdetectie 0 or 1.
         cmbRemote.SelectedIndex = frmMain.InstelSirene.RemoteTestActiveren
         ' The stored frequency is 1-based and the list is 0-based, so a stored 3 selects index 2.
         cmbBatterijtestfrequentie.SelectedIndex = frmMain.InstelSirene.Batterijtestfrequentie - 1
-        cmbBatterijfoutdetectie.SelectedIndex = frmMain.InstelSirene.Batterijfoutdectectie
+        cmbBatterijfoutdetectie.SelectedIndex = frmMain.InstelSirene.Batterijfoutdetectie
 
         ' Polariteit packs two settings: 1 and 2 are positive, 4 and 5 negative, and the second of
         ' each pair is set when the main form's cmbGebalanceerd index is not 0.
@@ -118,7 +118,7 @@ Public Class frmAdvanced
         ' Hidden combos still hold the values set in Load, so applying writes those same values
         ' back.
         frmMain.InstelSirene.RemoteTestActiveren = cmbRemote.SelectedIndex
-        frmMain.InstelSirene.Batterijfoutdectectie = cmbBatterijfoutdetectie.SelectedIndex
+        frmMain.InstelSirene.Batterijfoutdetectie = cmbBatterijfoutdetectie.SelectedIndex
         frmMain.InstelSirene.Batterijtestfrequentie = cmbBatterijtestfrequentie.SelectedIndex + 1
 
         ' For example, Negatief with cmbGebalanceerd at index 1 stores 5. With no polarity

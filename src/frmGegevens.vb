@@ -4,7 +4,7 @@ Public Class frmGegevens
     Private clsGegEvenementen As clsEvenement()
     Private tryGegEvenementen As clsEvenement()
     Public CheckTimeFormat As clsCheckTimeFormat
-    Private ngegevenscount As Integer = 0
+    Private nInstallatienummer As Integer = 0
     ''' <summary>
     ''' Declared with upper bound 128, so indices 0 to 128 exist; only 2 to MAXSIEMENSWAARDE are
     ''' filled and shown, leaving 0 and 1 unused.
@@ -93,37 +93,37 @@ Public Class frmGegevens
 
         ' The number that is returned becomes the current installation, and it is written back to
         ' the text box after loading, so the box shows the number that was actually loaded.
-        ngegevenscount = findInstallatienummer(1, ngegevenscount)
-        findcustomer(2, ngegevenscount)
+        nInstallatienummer = findInstallatienummer(1, nInstallatienummer)
+        findcustomer(2, nInstallatienummer)
         visualevenement()
-        txtInstallatienummer.Text = ngegevenscount
+        txtInstallatienummer.Text = nInstallatienummer
 
     End Sub
 
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
 
-        ngegevenscount = findInstallatienummer(1, ngegevenscount)
-        findcustomer(2, ngegevenscount)
+        nInstallatienummer = findInstallatienummer(1, nInstallatienummer)
+        findcustomer(2, nInstallatienummer)
         visualevenement()
-        txtInstallatienummer.Text = ngegevenscount
+        txtInstallatienummer.Text = nInstallatienummer
 
     End Sub
 
     Private Sub btnPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevious.Click
 
-        ngegevenscount = findInstallatienummer(3, ngegevenscount)
-        findcustomer(2, ngegevenscount)
+        nInstallatienummer = findInstallatienummer(3, nInstallatienummer)
+        findcustomer(2, nInstallatienummer)
         visualevenement()
-        txtInstallatienummer.Text = ngegevenscount
+        txtInstallatienummer.Text = nInstallatienummer
 
     End Sub
 
     Private Sub BtnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnd.Click
 
-        ngegevenscount = findInstallatienummer(4, ngegevenscount)
-        findcustomer(2, ngegevenscount)
+        nInstallatienummer = findInstallatienummer(4, nInstallatienummer)
+        findcustomer(2, nInstallatienummer)
         visualevenement()
-        txtInstallatienummer.Text = ngegevenscount
+        txtInstallatienummer.Text = nInstallatienummer
 
     End Sub
 
@@ -131,10 +131,10 @@ Public Class frmGegevens
 
         ' The "00000" mask allows at most five digits, so the highest number that can be entered
         ' is 99999. An empty box searches for 0.
-        ngegevenscount = Val(txtInstallatienummer.Text)
-        findcustomer(2, ngegevenscount)
+        nInstallatienummer = Val(txtInstallatienummer.Text)
+        findcustomer(2, nInstallatienummer)
         visualevenement()
-        txtInstallatienummer.Text = ngegevenscount
+        txtInstallatienummer.Text = nInstallatienummer
 
     End Sub
 
@@ -242,7 +242,7 @@ Public Class frmGegevens
         If lblParHoldoffMeting.Text <> "" Then
             ' This appends "V" to the label's own text, so it too needs fresh raw text before each
             ' call.
-            lblParHoldoffMeting.Text = frmMain.UHolfdoff(lblParHoldoffMeting.Text) & "V"
+            lblParHoldoffMeting.Text = frmMain.UHoldoff(lblParHoldoffMeting.Text) & "V"
         Else
             lblParHoldoffMeting.Text = ""
         End If
@@ -333,7 +333,7 @@ errhdl:
         End If
 
         If lblParHoldoffMeting.Text <> "" Then
-            lblParHoldoffMeting.Text = frmMain.UHolfdoff(lblParHoldoffMeting.Text) & "V"
+            lblParHoldoffMeting.Text = frmMain.UHoldoff(lblParHoldoffMeting.Text) & "V"
         Else
             lblParHoldoffMeting.Text = ""
         End If
@@ -344,10 +344,10 @@ errhdl:
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
 
-        ngegevenscount = findInstallatienummer(2, ngegevenscount)
-        findcustomer(2, ngegevenscount)
+        nInstallatienummer = findInstallatienummer(2, nInstallatienummer)
+        findcustomer(2, nInstallatienummer)
         visualevenement()
-        txtInstallatienummer.Text = ngegevenscount
+        txtInstallatienummer.Text = nInstallatienummer
 
     End Sub
 

@@ -18,8 +18,8 @@ Partial Class frmLogin
     Private Sub InitializeComponent()
         Me.lblUserName = New System.Windows.Forms.Label()
         Me.txtUserName = New System.Windows.Forms.TextBox()
-        Me.lblPasword = New System.Windows.Forms.Label()
-        Me.txtPasword = New System.Windows.Forms.TextBox()
+        Me.lblPassword = New System.Windows.Forms.Label()
+        Me.txtPassword = New System.Windows.Forms.TextBox()
         Me.OK_Button = New System.Windows.Forms.Button()
         Me.Cancel_Button = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -39,21 +39,21 @@ Partial Class frmLogin
         Me.txtUserName.Size = New System.Drawing.Size(160, 20)
         Me.txtUserName.TabIndex = 1
         '
-        'lblPasword
+        'lblPassword
         '
-        Me.lblPasword.Location = New System.Drawing.Point(12, 50)
-        Me.lblPasword.Name = "lblPasword"
-        Me.lblPasword.Size = New System.Drawing.Size(110, 20)
-        Me.lblPasword.TabIndex = 2
-        Me.lblPasword.Text = "Paswoord"
+        Me.lblPassword.Location = New System.Drawing.Point(12, 50)
+        Me.lblPassword.Name = "lblPassword"
+        Me.lblPassword.Size = New System.Drawing.Size(110, 20)
+        Me.lblPassword.TabIndex = 2
+        Me.lblPassword.Text = "Paswoord"
         '
-        'txtPasword
+        'txtPassword
         '
-        Me.txtPasword.Location = New System.Drawing.Point(128, 47)
-        Me.txtPasword.Name = "txtPasword"
-        Me.txtPasword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
-        Me.txtPasword.Size = New System.Drawing.Size(160, 20)
-        Me.txtPasword.TabIndex = 3
+        Me.txtPassword.Location = New System.Drawing.Point(128, 47)
+        Me.txtPassword.Name = "txtPassword"
+        Me.txtPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.txtPassword.Size = New System.Drawing.Size(160, 20)
+        Me.txtPassword.TabIndex = 3
         '
         'OK_Button
         '
@@ -80,8 +80,8 @@ Partial Class frmLogin
         Me.ClientSize = New System.Drawing.Size(304, 122)
         Me.Controls.Add(Me.Cancel_Button)
         Me.Controls.Add(Me.OK_Button)
-        Me.Controls.Add(Me.txtPasword)
-        Me.Controls.Add(Me.lblPasword)
+        Me.Controls.Add(Me.txtPassword)
+        Me.Controls.Add(Me.lblPassword)
         Me.Controls.Add(Me.txtUserName)
         Me.Controls.Add(Me.lblUserName)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -97,8 +97,8 @@ Partial Class frmLogin
     End Sub
     Friend WithEvents lblUserName As System.Windows.Forms.Label
     Friend WithEvents txtUserName As System.Windows.Forms.TextBox
-    Friend WithEvents lblPasword As System.Windows.Forms.Label
-    Friend WithEvents txtPasword As System.Windows.Forms.TextBox
+    Friend WithEvents lblPassword As System.Windows.Forms.Label
+    Friend WithEvents txtPassword As System.Windows.Forms.TextBox
     Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Cancel_Button As System.Windows.Forms.Button
 End Class

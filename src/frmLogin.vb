@@ -1,5 +1,5 @@
 ''' <summary>
-''' Asks for a user name and password and keeps them in frmMain.myUserName and frmMain.myPasword.
+''' Asks for a user name and password and keeps them in frmMain.myUserName and frmMain.myPassword.
 ''' The program holds no user list and no password, so every login is refused and bPassword and
 ''' bDebug stay False.
 ''' </summary>
@@ -7,7 +7,7 @@ Public Class frmLogin
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         frmMain.myUserName = txtUserName.Text
-        frmMain.myPasword = txtPasword.Text
+        frmMain.myPassword = txtPassword.Text
         MsgBox(ml_string(395, "Login geweigerd"), MsgBoxStyle.OkOnly, ml_string(390, "Login"))
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
@@ -25,7 +25,7 @@ Public Class frmLogin
     Private Sub ml_UpdateControls()
         Me.Text = ml_string(390, "Login")
         lblUserName.Text = ml_string(393, "Gebruikersnaam")
-        lblPasword.Text = ml_string(394, "Paswoord")
+        lblPassword.Text = ml_string(394, "Paswoord")
         OK_Button.Text = ml_string(74, "OK")
         Cancel_Button.Text = ml_string(73, "Cancel")
     End Sub

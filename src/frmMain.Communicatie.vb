@@ -295,10 +295,10 @@ SetSerialError:
             serTxBuf(5) = 0
         End If
         serTxBuf(6) = InstelSirene.Batterijtestfrequentie
-        ' Byte 7 carries Batterijfoutdectectie in the high nibble (value 1 sets bit 4) and
+        ' Byte 7 carries Batterijfoutdetectie in the high nibble (value 1 sets bit 4) and
         ' RemoteTestActiveren in the low nibble; ProcessTable2 splits byte 15 of the reply the
         ' same way.
-        If InstelSirene.Batterijfoutdectectie = 1 Then
+        If InstelSirene.Batterijfoutdetectie = 1 Then
             serTxBuf(7) = 16 + InstelSirene.RemoteTestActiveren
         Else
             serTxBuf(7) = InstelSirene.RemoteTestActiveren
@@ -458,8 +458,8 @@ SetSerialError:
         IngesteldSirene.Batterijtestfrequentie = serRxBuf(14)
         IngesteldSirene.RemoteTestActiveren = serRxBuf(15) And 15
 
-        IngesteldSirene.Batterijfoutdectectie = serRxBuf(15) And 240
-        IngesteldSirene.Batterijfoutdectectie = (IngesteldSirene.Batterijfoutdectectie >> 4)
+        IngesteldSirene.Batterijfoutdetectie = serRxBuf(15) And 240
+        IngesteldSirene.Batterijfoutdetectie = (IngesteldSirene.Batterijfoutdetectie >> 4)
 
 
         RxMsb = serRxBuf(16)
@@ -529,7 +529,7 @@ SetSerialError:
             InstelSirene.Tampertesttijd = IngesteldSirene.Tampertesttijd
             InstelSirene.Batterijtestfrequentie = IngesteldSirene.Batterijtestfrequentie
             InstelSirene.RemoteTestActiveren = IngesteldSirene.RemoteTestActiveren
-            InstelSirene.Batterijfoutdectectie = IngesteldSirene.Batterijfoutdectectie
+            InstelSirene.Batterijfoutdetectie = IngesteldSirene.Batterijfoutdetectie
         End If
     End Sub
 

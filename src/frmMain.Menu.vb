@@ -21,7 +21,7 @@ Partial Public Class frmMain
 	''' Order matters here. The language must be read before controls are labelled, and Init must
 	''' exist before the first Init(...) lookup further down.
 	''' </summary>
-	Private Sub Mainfrm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+	Private Sub frmMain_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         'Read language file
         ModVar.LoadXML()
@@ -439,7 +439,7 @@ VOUT:
     
     End Sub
 
-    Private Sub TxTimer_Tick_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TxTimer.Tick
+    Private Sub TxTimer_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TxTimer.Tick
 
         ' Sending is paced by this timer's interval, not by whoever queued the data.
         TransmitSerial()

@@ -156,7 +156,7 @@ Partial Public Class frmMain
         Else
             lblParSiemensmeting.Text = "< 2 * 10"
         End If
-        lblParHoldoffMeting.Text = UHolfdoff(IngesteldSirene.Holdoffmeting) + "V"
+        lblParHoldoffMeting.Text = UHoldoff(IngesteldSirene.Holdoffmeting) + "V"
 
         If IngesteldSirene.Geluidstest Then
             lblGeluidsTest.Text = Init(9)
@@ -213,7 +213,7 @@ Partial Public Class frmMain
         frmAdvanced.lblBatterijtestfrequentie.Text = lblBatterijtestfrequentie.Text
         frmAdvanced.lblPolariteit.Text = lblParPolariteit.Text
         ' Values other than 0 and 1 leave the previous text on frmAdvanced.
-        Select Case IngesteldSirene.Batterijfoutdectectie
+        Select Case IngesteldSirene.Batterijfoutdetectie
             Case 0
                 frmAdvanced.lblRemoteBatterijfout.Text = ml_string(234, "Niet Actief")
             Case 1
@@ -242,7 +242,7 @@ Partial Public Class frmMain
     ''' decimal separator. Each band starts where the previous one ends, so the first match wins.
     ''' For example, 12.0 falls in (11.95, 12.04] and shows "12,3".
     ''' </summary>
-    Public Function UHolfdoff(ByVal Uin As Double) As String
+    Public Function UHoldoff(ByVal Uin As Double) As String
 
         Dim strU As String = ""
 
@@ -550,25 +550,25 @@ Partial Public Class frmMain
         Next
     End Sub
     Public Sub GetEvenementen()
-        Dim cnt2 As Integer = 1
+        Dim pos As Integer = 1
         ' Reads two characters per event at positions 1, 3, 5 and so on, the layout
         ' SaveEvenementen writes for these fields.
         For i As Integer = 1 To MAXEVENEMENT
-            Evenementen(i).Week = CInt(Mid(strweek, cnt2, 2))
-            Evenementen(i).Dag = CInt(Mid(strDag, cnt2, 2))
-            Evenementen(i).Uur = CInt(Mid(strUur, cnt2, 2))
-            Evenementen(i).Min = CInt(Mid(strMin, cnt2, 2))
-            Evenementen(i).NrEvenement = CInt(Mid(strNrEvenement, cnt2, 2))
-            Evenementen(i).ActieEvenement = CInt(Mid(strActieEvenement, cnt2, 2))
+            Evenementen(i).Week = CInt(Mid(strweek, pos, 2))
+            Evenementen(i).Dag = CInt(Mid(strDag, pos, 2))
+            Evenementen(i).Uur = CInt(Mid(strUur, pos, 2))
+            Evenementen(i).Min = CInt(Mid(strMin, pos, 2))
+            Evenementen(i).NrEvenement = CInt(Mid(strNrEvenement, pos, 2))
+            Evenementen(i).ActieEvenement = CInt(Mid(strActieEvenement, pos, 2))
 
-            cnt2 = cnt2 + 2
+            pos = pos + 2
 
         Next
-        cnt2 = 1
+        pos = 1
         ' Conductance values take four characters each, as SaveEvenementen writes them.
         For i As Integer = 2 To MAXSIEMENSWAARDE
-            SiemensWaarde(i) = CInt(Mid(strSiemens, cnt2, 4))
-            cnt2 = cnt2 + 4
+            SiemensWaarde(i) = CInt(Mid(strSiemens, pos, 4))
+            pos = pos + 4
         Next
     End Sub
     Public Function visualEvenement(ByVal nrEvenement As Integer, ByVal nrActieEvenement As Integer) As String

@@ -74,7 +74,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Field arrays declared without bounds start as Nothing. They must be sized, for example with
     ''' ReDim, before any indexing or Length call, or a NullReferenceException follows. The event
-    ''' arrays are sized in Mainfrm_Load; the conductance values and serRxBuf and serTxBuf here.
+    ''' arrays are sized in frmMain_Load; the conductance values and serRxBuf and serTxBuf here.
     ''' </summary>
     Public SiemensWaarde(MAXSIEMENSWAARDE) As Integer
     Public SiemensOldWaarde(MAXSIEMENSWAARDE) As Integer
@@ -84,7 +84,7 @@ Partial Public Class frmMain
     Private TempEvenement As clsEvenement
     Private TryEvenementen() As clsEvenement
     Public Port As Integer
-    Public myPasword As String
+    Public myPassword As String
     Public myUserName As String
 
     Public bRefreshInstallateurTesten As Boolean

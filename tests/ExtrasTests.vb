@@ -23,13 +23,13 @@ Public Class ExtrasTests
         OnDialog(Sub(d)
                      Dim l As frmLogin = DirectCast(d, frmLogin)
                      l.txtUserName.Text = "installateur"
-                     l.txtPasword.Text = "geheim"
+                     l.txtPassword.Text = "geheim"
                      OnDialog(Sub(m) melding = MessageText(m))
                      l.OK_Button.PerformClick()
                  End Sub)
         f.LoginToolStripMenuItem.PerformClick()
         Assert.That(melding, [Is].EqualTo("Login geweigerd"))
-        Assert.That({f.myUserName, f.myPasword}, [Is].EqualTo({"installateur", "geheim"}))
+        Assert.That({f.myUserName, f.myPassword}, [Is].EqualTo({"installateur", "geheim"}))
         Assert.That(f.bPassword Or f.bDebug, [Is].False)
     End Sub
 

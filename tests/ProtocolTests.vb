@@ -67,7 +67,7 @@ Public Class ProtocolTests
         Dim s As clsParameters = frmMain.IngesteldSirene
         Assert.That({s.EvenementenTeller, s.BatterijMaandTeller, s.Firmware}, [Is].EqualTo({7, 9, 35}))
         Assert.That(s.ShowTriggerPolariteit And Not s.ShowPolariteit, "firmware low nibble 3")
-        Assert.That({s.RemoteTestActiveren, s.Batterijfoutdectectie}, [Is].EqualTo({2, 1}))
+        Assert.That({s.RemoteTestActiveren, s.Batterijfoutdetectie}, [Is].EqualTo({2, 1}))
         Assert.That({s.Installatienummer, s.Geluidtesttijd, s.Tampertesttijd, s.Siemensmeting}, [Is].EqualTo({300, 3, 5, 32}))
         Assert.That(s.Holdoffmeting, [Is].EqualTo(12.98).Within(0.01))
         Assert.That({s.Holdofftest, s.Siemenstest, s.Geluidstest, s.Tampertest}, [Is].EqualTo({False, True, False, True}))
@@ -108,7 +108,7 @@ Public Class ProtocolTests
     <Test>
     Public Sub HoldoffVoltageBands()
         Dim f As frmMain = StartMain(NewFolder())
-        Assert.That({f.UHolfdoff(0.0), f.UHolfdoff(10.45), f.UHolfdoff(10.46), f.UHolfdoff(12.0), f.UHolfdoff(13.26), f.UHolfdoff(13.27)},
+        Assert.That({f.UHoldoff(0.0), f.UHoldoff(10.45), f.UHoldoff(10.46), f.UHoldoff(12.0), f.UHoldoff(13.26), f.UHoldoff(13.27)},
                     [Is].EqualTo({"---", "<10,6", "10,6", "12,3", "14,3", ">=14,5"}))
     End Sub
 
