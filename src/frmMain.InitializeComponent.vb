@@ -223,7 +223,7 @@ Partial Public Class frmMain
         '
         'ToolStripProgressBarCom
         '
-        Me.ToolStripProgressBarCom.Maximum = TIMEMULTIPLYTAMPERTEST
+        Me.ToolStripProgressBarCom.Maximum = 10
         Me.ToolStripProgressBarCom.Name = "ToolStripProgressBarCom"
         Me.ToolStripProgressBarCom.Size = New System.Drawing.Size(100, 17)
         Me.ToolStripProgressBarCom.Visible = False
@@ -309,7 +309,7 @@ Partial Public Class frmMain
         Me.txtReferentie.Location = New System.Drawing.Point(120, 116)
         Me.txtReferentie.Name = "txtReferentie"
         Me.txtReferentie.Size = New System.Drawing.Size(164, 18)
-        Me.txtReferentie.TabIndex = MAXLENTX
+        Me.txtReferentie.TabIndex = 15
         '
         'txtOnderhoudstechnieker
         '
@@ -349,7 +349,7 @@ Partial Public Class frmMain
         Me.txtBedrijf.Location = New System.Drawing.Point(120, 16)
         Me.txtBedrijf.Name = "txtBedrijf"
         Me.txtBedrijf.Size = New System.Drawing.Size(164, 18)
-        Me.txtBedrijf.TabIndex = TIMEMULTIPLYTAMPERTEST
+        Me.txtBedrijf.TabIndex = 10
         '
         'lblReferentienummer
         '
@@ -384,7 +384,7 @@ Partial Public Class frmMain
         'lblNummer
         '
         Me.lblNummer.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.lblNummer.Location = New System.Drawing.Point(288, MAXTXBUF)
+        Me.lblNummer.Location = New System.Drawing.Point(288, 40)
         Me.lblNummer.Name = "lblNummer"
         Me.lblNummer.Size = New System.Drawing.Size(104, 12)
         Me.lblNummer.TabIndex = 6
@@ -439,7 +439,7 @@ Partial Public Class frmMain
         '
         Me.lblContactPersoon.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Bold)
         Me.lblContactPersoon.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.lblContactPersoon.Location = New System.Drawing.Point(4, MAXTXBUF)
+        Me.lblContactPersoon.Location = New System.Drawing.Point(4, 40)
         Me.lblContactPersoon.Name = "lblContactPersoon"
         Me.lblContactPersoon.Size = New System.Drawing.Size(112, 12)
         Me.lblContactPersoon.TabIndex = 1
@@ -458,8 +458,8 @@ Partial Public Class frmMain
         '
         'SerialPort
         '
-        Me.SerialPort.ReadBufferSize = MAXSIEMENSWAARDE
-        Me.SerialPort.WriteBufferSize = MAXSIEMENSWAARDE
+        Me.SerialPort.ReadBufferSize = 128
+        Me.SerialPort.WriteBufferSize = 128
         '
         'GroupBox1
         '
@@ -485,7 +485,7 @@ Partial Public Class frmMain
         '
         Me.lblTypeSIrene.AutoSize = True
         Me.lblTypeSIrene.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Bold)
-        Me.lblTypeSIrene.Location = New System.Drawing.Point(408, MAXEVENEMENT)
+        Me.lblTypeSIrene.Location = New System.Drawing.Point(408, 32)
         Me.lblTypeSIrene.Name = "lblTypeSIrene"
         Me.lblTypeSIrene.Size = New System.Drawing.Size(11, 12)
         Me.lblTypeSIrene.TabIndex = 9
@@ -494,7 +494,7 @@ Partial Public Class frmMain
         'lblSireneType
         '
         Me.lblSireneType.AutoSize = True
-        Me.lblSireneType.Location = New System.Drawing.Point(316, MAXEVENEMENT)
+        Me.lblSireneType.Location = New System.Drawing.Point(316, 32)
         Me.lblSireneType.Name = "lblSireneType"
         Me.lblSireneType.Size = New System.Drawing.Size(71, 12)
         Me.lblSireneType.TabIndex = 8
@@ -514,7 +514,7 @@ Partial Public Class frmMain
         '
         Me.lblLanguage.AutoSize = True
         Me.lblLanguage.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Bold)
-        Me.lblLanguage.Location = New System.Drawing.Point(80, MAXEVENEMENT)
+        Me.lblLanguage.Location = New System.Drawing.Point(80, 32)
         Me.lblLanguage.Name = "lblLanguage"
         Me.lblLanguage.Size = New System.Drawing.Size(11, 12)
         Me.lblLanguage.TabIndex = 6
@@ -552,9 +552,9 @@ Partial Public Class frmMain
         'lblTaal
         '
         Me.lblTaal.AutoSize = True
-        Me.lblTaal.Location = New System.Drawing.Point(16, MAXEVENEMENT)
+        Me.lblTaal.Location = New System.Drawing.Point(16, 32)
         Me.lblTaal.Name = "lblTaal"
-        Me.lblTaal.Size = New System.Drawing.Size(MAXLENGTHTABLE2, 12)
+        Me.lblTaal.Size = New System.Drawing.Size(30, 12)
         Me.lblTaal.TabIndex = 1
         Me.lblTaal.Text = "Taal:"
         '
@@ -616,7 +616,7 @@ Partial Public Class frmMain
         Me.TableLayoutPanel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Bold)
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(8, 16)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
-        Me.TableLayoutPanel1.RowCount = TIMEMULTIPLYTAMPERTEST
+        Me.TableLayoutPanel1.RowCount = 10
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 21.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 21.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 21.0!))
@@ -637,7 +637,7 @@ Partial Public Class frmMain
         Me.UpDownSirentijd.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.UpDownSirentijd.Name = "UpDownSirentijd"
         Me.UpDownSirentijd.Size = New System.Drawing.Size(36, 18)
-        Me.UpDownSirentijd.TabIndex = TIMEMULTIPLYTAMPERTEST
+        Me.UpDownSirentijd.TabIndex = 10
         Me.UpDownSirentijd.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'lblParInstallatienummer
@@ -647,7 +647,7 @@ Partial Public Class frmMain
         Me.lblParInstallatienummer.Location = New System.Drawing.Point(129, 125)
         Me.lblParInstallatienummer.Name = "lblParInstallatienummer"
         Me.lblParInstallatienummer.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblParInstallatienummer.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblParInstallatienummer.Size = New System.Drawing.Size(23, 15)
         Me.lblParInstallatienummer.TabIndex = 19
         Me.lblParInstallatienummer.Text = "???"
         Me.lblParInstallatienummer.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -659,7 +659,7 @@ Partial Public Class frmMain
         Me.lblParBatterijtest.Location = New System.Drawing.Point(129, 104)
         Me.lblParBatterijtest.Name = "lblParBatterijtest"
         Me.lblParBatterijtest.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblParBatterijtest.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblParBatterijtest.Size = New System.Drawing.Size(23, 15)
         Me.lblParBatterijtest.TabIndex = 16
         Me.lblParBatterijtest.Text = "???"
         Me.lblParBatterijtest.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -671,7 +671,7 @@ Partial Public Class frmMain
         Me.lblParPolariteit.Location = New System.Drawing.Point(129, 63)
         Me.lblParPolariteit.Name = "lblParPolariteit"
         Me.lblParPolariteit.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblParPolariteit.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblParPolariteit.Size = New System.Drawing.Size(23, 15)
         Me.lblParPolariteit.TabIndex = 14
         Me.lblParPolariteit.Text = "???"
         Me.lblParPolariteit.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -713,7 +713,7 @@ Partial Public Class frmMain
         Me.Label3.Location = New System.Drawing.Point(3, 21)
         Me.Label3.Name = "Label3"
         Me.Label3.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label3.Size = New System.Drawing.Size(53, MAXLENTX)
+        Me.Label3.Size = New System.Drawing.Size(53, 15)
         Me.Label3.TabIndex = 4
         Me.Label3.Text = "Sirenetijd"
         '
@@ -724,7 +724,7 @@ Partial Public Class frmMain
         Me.Label4.Location = New System.Drawing.Point(3, 42)
         Me.Label4.Name = "Label4"
         Me.Label4.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label4.Size = New System.Drawing.Size(59, MAXLENTX)
+        Me.Label4.Size = New System.Drawing.Size(59, 15)
         Me.Label4.TabIndex = 5
         Me.Label4.Text = "Sirenetoon"
         '
@@ -735,8 +735,8 @@ Partial Public Class frmMain
         Me.lblParSirenetijd.Location = New System.Drawing.Point(129, 21)
         Me.lblParSirenetijd.Name = "lblParSirenetijd"
         Me.lblParSirenetijd.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblParSirenetijd.Size = New System.Drawing.Size(23, MAXLENTX)
-        Me.lblParSirenetijd.TabIndex = TIMEMULTIPLYTAMPERTEST
+        Me.lblParSirenetijd.Size = New System.Drawing.Size(23, 15)
+        Me.lblParSirenetijd.TabIndex = 10
         Me.lblParSirenetijd.Text = "???"
         Me.lblParSirenetijd.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
@@ -747,7 +747,7 @@ Partial Public Class frmMain
         Me.Label6.Location = New System.Drawing.Point(3, 125)
         Me.Label6.Name = "Label6"
         Me.Label6.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label6.Size = New System.Drawing.Size(96, MAXLENTX)
+        Me.Label6.Size = New System.Drawing.Size(96, 15)
         Me.Label6.TabIndex = 7
         Me.Label6.Text = "Installatienummer"
         '
@@ -758,7 +758,7 @@ Partial Public Class frmMain
         Me.Label5.Location = New System.Drawing.Point(3, 104)
         Me.Label5.Name = "Label5"
         Me.Label5.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label5.Size = New System.Drawing.Size(62, MAXLENTX)
+        Me.Label5.Size = New System.Drawing.Size(62, 15)
         Me.Label5.TabIndex = 6
         Me.Label5.Text = "Batterijtest"
         '
@@ -769,7 +769,7 @@ Partial Public Class frmMain
         Me.lblPolariteit.Location = New System.Drawing.Point(3, 63)
         Me.lblPolariteit.Name = "lblPolariteit"
         Me.lblPolariteit.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblPolariteit.Size = New System.Drawing.Size(51, MAXLENTX)
+        Me.lblPolariteit.Size = New System.Drawing.Size(51, 15)
         Me.lblPolariteit.TabIndex = 18
         Me.lblPolariteit.Text = "Polariteit"
         '
@@ -790,7 +790,7 @@ Partial Public Class frmMain
         Me.Label7.Location = New System.Drawing.Point(3, 84)
         Me.Label7.Name = "Label7"
         Me.Label7.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label7.Size = New System.Drawing.Size(115, MAXLENTX)
+        Me.Label7.Size = New System.Drawing.Size(115, 15)
         Me.Label7.TabIndex = 49
         Me.Label7.Text = "Tamper bij kabelbreuk"
         '
@@ -800,7 +800,7 @@ Partial Public Class frmMain
         Me.cmbSireneToon.Location = New System.Drawing.Point(229, 45)
         Me.cmbSireneToon.Name = "cmbSireneToon"
         Me.cmbSireneToon.Size = New System.Drawing.Size(196, 20)
-        Me.cmbSireneToon.TabIndex = MAXLENGTHTABLE2
+        Me.cmbSireneToon.TabIndex = 30
         '
         'cmbPolariteit
         '
@@ -829,7 +829,7 @@ Partial Public Class frmMain
         Me.lblParGebalanceerd.Location = New System.Drawing.Point(129, 84)
         Me.lblParGebalanceerd.Name = "lblParGebalanceerd"
         Me.lblParGebalanceerd.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblParGebalanceerd.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblParGebalanceerd.Size = New System.Drawing.Size(23, 15)
         Me.lblParGebalanceerd.TabIndex = 51
         Me.lblParGebalanceerd.Text = "???"
         Me.lblParGebalanceerd.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -841,7 +841,7 @@ Partial Public Class frmMain
         Me.lblStrRemoteTest.Location = New System.Drawing.Point(3, 171)
         Me.lblStrRemoteTest.Name = "lblStrRemoteTest"
         Me.lblStrRemoteTest.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblStrRemoteTest.Size = New System.Drawing.Size(67, MAXLENTX)
+        Me.lblStrRemoteTest.Size = New System.Drawing.Size(67, 15)
         Me.lblStrRemoteTest.TabIndex = 47
         Me.lblStrRemoteTest.Text = "Remote test"
         Me.lblStrRemoteTest.Visible = False
@@ -853,7 +853,7 @@ Partial Public Class frmMain
         Me.Label14.Location = New System.Drawing.Point(3, 150)
         Me.Label14.Name = "Label14"
         Me.Label14.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label14.Size = New System.Drawing.Size(86, MAXLENTX)
+        Me.Label14.Size = New System.Drawing.Size(86, 15)
         Me.Label14.TabIndex = 42
         Me.Label14.Text = "Batterijtestfreq."
         '
@@ -864,7 +864,7 @@ Partial Public Class frmMain
         Me.lblRemoteTest.Location = New System.Drawing.Point(129, 171)
         Me.lblRemoteTest.Name = "lblRemoteTest"
         Me.lblRemoteTest.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblRemoteTest.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblRemoteTest.Size = New System.Drawing.Size(23, 15)
         Me.lblRemoteTest.TabIndex = 46
         Me.lblRemoteTest.Text = "???"
         Me.lblRemoteTest.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -877,7 +877,7 @@ Partial Public Class frmMain
         Me.lblBatterijtestfrequentie.Location = New System.Drawing.Point(129, 150)
         Me.lblBatterijtestfrequentie.Name = "lblBatterijtestfrequentie"
         Me.lblBatterijtestfrequentie.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblBatterijtestfrequentie.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblBatterijtestfrequentie.Size = New System.Drawing.Size(23, 15)
         Me.lblBatterijtestfrequentie.TabIndex = 43
         Me.lblBatterijtestfrequentie.Text = "???"
         Me.lblBatterijtestfrequentie.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -906,7 +906,7 @@ Partial Public Class frmMain
         Me.chkBatterijTest.AutoSize = True
         Me.chkBatterijTest.Location = New System.Drawing.Point(229, 107)
         Me.chkBatterijTest.Name = "chkBatterijTest"
-        Me.chkBatterijTest.Size = New System.Drawing.Size(55, MAXLENTX)
+        Me.chkBatterijTest.Size = New System.Drawing.Size(55, 15)
         Me.chkBatterijTest.TabIndex = 27
         Me.chkBatterijTest.Text = "Actief"
         Me.chkBatterijTest.UseVisualStyleBackColor = True
@@ -919,7 +919,7 @@ Partial Public Class frmMain
         Me.Panel1.Controls.Add(Me.txtInstallatienummer)
         Me.Panel1.Controls.Add(Me.btnNieuwInstal)
         Me.Panel1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Panel1.Location = New System.Drawing.Point(229, MAXSIEMENSWAARDE)
+        Me.Panel1.Location = New System.Drawing.Point(229, 128)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(199, 19)
         Me.Panel1.TabIndex = 52
@@ -961,7 +961,7 @@ Partial Public Class frmMain
         Me.lblParSirenetoon.Location = New System.Drawing.Point(129, 42)
         Me.lblParSirenetoon.Name = "lblParSirenetoon"
         Me.lblParSirenetoon.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblParSirenetoon.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblParSirenetoon.Size = New System.Drawing.Size(23, 15)
         Me.lblParSirenetoon.TabIndex = 12
         Me.lblParSirenetoon.Text = "???"
         Me.lblParSirenetoon.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -1031,7 +1031,7 @@ Partial Public Class frmMain
         Me.Label18.Location = New System.Drawing.Point(3, 125)
         Me.Label18.Name = "Label18"
         Me.Label18.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label18.Size = New System.Drawing.Size(78, MAXLENTX)
+        Me.Label18.Size = New System.Drawing.Size(78, 15)
         Me.Label18.TabIndex = 20
         Me.Label18.Text = "Tampertesttijd"
         '
@@ -1041,7 +1041,7 @@ Partial Public Class frmMain
         Me.lblGeluidtesttijd.Location = New System.Drawing.Point(129, 104)
         Me.lblGeluidtesttijd.Name = "lblGeluidtesttijd"
         Me.lblGeluidtesttijd.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblGeluidtesttijd.Size = New System.Drawing.Size(0, MAXLENTX)
+        Me.lblGeluidtesttijd.Size = New System.Drawing.Size(0, 15)
         Me.lblGeluidtesttijd.TabIndex = 19
         Me.lblGeluidtesttijd.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
@@ -1051,7 +1051,7 @@ Partial Public Class frmMain
         Me.lblTampertest.Location = New System.Drawing.Point(129, 83)
         Me.lblTampertest.Name = "lblTampertest"
         Me.lblTampertest.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblTampertest.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblTampertest.Size = New System.Drawing.Size(23, 15)
         Me.lblTampertest.TabIndex = 16
         Me.lblTampertest.Text = "???"
         Me.lblTampertest.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -1062,7 +1062,7 @@ Partial Public Class frmMain
         Me.lblGeluidsTest.Location = New System.Drawing.Point(129, 62)
         Me.lblGeluidsTest.Name = "lblGeluidsTest"
         Me.lblGeluidsTest.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblGeluidsTest.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblGeluidsTest.Size = New System.Drawing.Size(23, 15)
         Me.lblGeluidsTest.TabIndex = 14
         Me.lblGeluidsTest.Text = "???"
         Me.lblGeluidsTest.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -1073,7 +1073,7 @@ Partial Public Class frmMain
         Me.lblParHoldoffMeting.Location = New System.Drawing.Point(129, 41)
         Me.lblParHoldoffMeting.Name = "lblParHoldoffMeting"
         Me.lblParHoldoffMeting.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblParHoldoffMeting.Size = New System.Drawing.Size(23, MAXLENTX)
+        Me.lblParHoldoffMeting.Size = New System.Drawing.Size(23, 15)
         Me.lblParHoldoffMeting.TabIndex = 12
         Me.lblParHoldoffMeting.Text = "???"
         Me.lblParHoldoffMeting.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -1102,7 +1102,7 @@ Partial Public Class frmMain
         Me.Label13.Location = New System.Drawing.Point(3, 41)
         Me.Label13.Name = "Label13"
         Me.Label13.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label13.Size = New System.Drawing.Size(79, MAXLENTX)
+        Me.Label13.Size = New System.Drawing.Size(79, 15)
         Me.Label13.TabIndex = 5
         Me.Label13.Text = "Holdoff meting"
         '
@@ -1112,8 +1112,8 @@ Partial Public Class frmMain
         Me.lblParSiemensmeting.Location = New System.Drawing.Point(129, 20)
         Me.lblParSiemensmeting.Name = "lblParSiemensmeting"
         Me.lblParSiemensmeting.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblParSiemensmeting.Size = New System.Drawing.Size(23, MAXLENTX)
-        Me.lblParSiemensmeting.TabIndex = TIMEMULTIPLYTAMPERTEST
+        Me.lblParSiemensmeting.Size = New System.Drawing.Size(23, 15)
+        Me.lblParSiemensmeting.TabIndex = 10
         Me.lblParSiemensmeting.Text = "???"
         Me.lblParSiemensmeting.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
@@ -1123,7 +1123,7 @@ Partial Public Class frmMain
         Me.Label15.Location = New System.Drawing.Point(3, 104)
         Me.Label15.Name = "Label15"
         Me.Label15.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label15.Size = New System.Drawing.Size(73, MAXLENTX)
+        Me.Label15.Size = New System.Drawing.Size(73, 15)
         Me.Label15.TabIndex = 7
         Me.Label15.Text = "Geluidtesttijd"
         '
@@ -1133,7 +1133,7 @@ Partial Public Class frmMain
         Me.Label16.Location = New System.Drawing.Point(3, 83)
         Me.Label16.Name = "Label16"
         Me.Label16.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label16.Size = New System.Drawing.Size(62, MAXLENTX)
+        Me.Label16.Size = New System.Drawing.Size(62, 15)
         Me.Label16.TabIndex = 6
         Me.Label16.Text = "Tampertest"
         '
@@ -1143,7 +1143,7 @@ Partial Public Class frmMain
         Me.Label17.Location = New System.Drawing.Point(3, 62)
         Me.Label17.Name = "Label17"
         Me.Label17.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label17.Size = New System.Drawing.Size(63, MAXLENTX)
+        Me.Label17.Size = New System.Drawing.Size(63, 15)
         Me.Label17.TabIndex = 18
         Me.Label17.Text = "Geluidstest"
         '
@@ -1162,13 +1162,13 @@ Partial Public Class frmMain
         Me.lblTampertesttijd.Location = New System.Drawing.Point(129, 125)
         Me.lblTampertesttijd.Name = "lblTampertesttijd"
         Me.lblTampertesttijd.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.lblTampertesttijd.Size = New System.Drawing.Size(0, MAXLENTX)
+        Me.lblTampertesttijd.Size = New System.Drawing.Size(0, 15)
         Me.lblTampertesttijd.TabIndex = 31
         Me.lblTampertesttijd.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
         'UpDownTampertesttijd
         '
-        Me.UpDownTampertesttijd.Location = New System.Drawing.Point(229, MAXSIEMENSWAARDE)
+        Me.UpDownTampertesttijd.Location = New System.Drawing.Point(229, 128)
         Me.UpDownTampertesttijd.Maximum = New Decimal(New Integer() {25, 0, 0, 0})
         Me.UpDownTampertesttijd.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.UpDownTampertesttijd.Name = "UpDownTampertesttijd"
@@ -1181,7 +1181,7 @@ Partial Public Class frmMain
         Me.chkSiemensMeting.AutoSize = True
         Me.chkSiemensMeting.Location = New System.Drawing.Point(229, 23)
         Me.chkSiemensMeting.Name = "chkSiemensMeting"
-        Me.chkSiemensMeting.Size = New System.Drawing.Size(55, MAXLENTX)
+        Me.chkSiemensMeting.Size = New System.Drawing.Size(55, 15)
         Me.chkSiemensMeting.TabIndex = 27
         Me.chkSiemensMeting.Text = "Actief"
         Me.chkSiemensMeting.UseVisualStyleBackColor = True
@@ -1191,7 +1191,7 @@ Partial Public Class frmMain
         Me.chkHoldoffmeting.AutoSize = True
         Me.chkHoldoffmeting.Location = New System.Drawing.Point(229, 44)
         Me.chkHoldoffmeting.Name = "chkHoldoffmeting"
-        Me.chkHoldoffmeting.Size = New System.Drawing.Size(55, MAXLENTX)
+        Me.chkHoldoffmeting.Size = New System.Drawing.Size(55, 15)
         Me.chkHoldoffmeting.TabIndex = 28
         Me.chkHoldoffmeting.Text = "Actief"
         Me.chkHoldoffmeting.UseVisualStyleBackColor = True
@@ -1201,7 +1201,7 @@ Partial Public Class frmMain
         Me.chkGeluidsTest.AutoSize = True
         Me.chkGeluidsTest.Location = New System.Drawing.Point(229, 65)
         Me.chkGeluidsTest.Name = "chkGeluidsTest"
-        Me.chkGeluidsTest.Size = New System.Drawing.Size(55, MAXLENTX)
+        Me.chkGeluidsTest.Size = New System.Drawing.Size(55, 15)
         Me.chkGeluidsTest.TabIndex = 29
         Me.chkGeluidsTest.Text = "Actief"
         Me.chkGeluidsTest.UseVisualStyleBackColor = True
@@ -1211,8 +1211,8 @@ Partial Public Class frmMain
         Me.chkTampertest.AutoSize = True
         Me.chkTampertest.Location = New System.Drawing.Point(229, 86)
         Me.chkTampertest.Name = "chkTampertest"
-        Me.chkTampertest.Size = New System.Drawing.Size(58, MAXLENTX)
-        Me.chkTampertest.TabIndex = MAXLENGTHTABLE2
+        Me.chkTampertest.Size = New System.Drawing.Size(58, 15)
+        Me.chkTampertest.TabIndex = 30
         Me.chkTampertest.Text = "Actiief"
         Me.chkTampertest.UseVisualStyleBackColor = True
         '
@@ -1222,7 +1222,7 @@ Partial Public Class frmMain
         Me.Label12.Location = New System.Drawing.Point(3, 20)
         Me.Label12.Name = "Label12"
         Me.Label12.Padding = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.Label12.Size = New System.Drawing.Size(104, MAXLENTX)
+        Me.Label12.Size = New System.Drawing.Size(104, 15)
         Me.Label12.TabIndex = 4
         Me.Label12.Text = "Batterijmeetwaarde"
         '
@@ -1258,11 +1258,11 @@ Partial Public Class frmMain
         'UpDownGeluidtesttijd
         '
         Me.UpDownGeluidtesttijd.Location = New System.Drawing.Point(229, 107)
-        Me.UpDownGeluidtesttijd.Maximum = New Decimal(New Integer() {TIMEMULTIPLYGELUIDTEST, 0, 0, 0})
+        Me.UpDownGeluidtesttijd.Maximum = New Decimal(New Integer() {180, 0, 0, 0})
         Me.UpDownGeluidtesttijd.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.UpDownGeluidtesttijd.Name = "UpDownGeluidtesttijd"
         Me.UpDownGeluidtesttijd.Size = New System.Drawing.Size(42, 18)
-        Me.UpDownGeluidtesttijd.TabIndex = MAXTXBUF
+        Me.UpDownGeluidtesttijd.TabIndex = 40
         Me.UpDownGeluidtesttijd.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'LstEvenementen
@@ -1312,8 +1312,8 @@ Partial Public Class frmMain
         Me.Label22.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Label22.Location = New System.Drawing.Point(168, 0)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(78, MAXLENTX)
-        Me.Label22.TabIndex = TIMEMULTIPLYTAMPERTEST
+        Me.Label22.Size = New System.Drawing.Size(78, 15)
+        Me.Label22.TabIndex = 10
         Me.Label22.Text = "Evenement"
         '
         'label30test
@@ -1322,7 +1322,7 @@ Partial Public Class frmMain
         Me.label30test.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
         Me.label30test.Location = New System.Drawing.Point(3, 0)
         Me.label30test.Name = "label30test"
-        Me.label30test.Size = New System.Drawing.Size(85, MAXLENTX)
+        Me.label30test.Size = New System.Drawing.Size(85, 15)
         Me.label30test.TabIndex = 11
         Me.label30test.Text = "Tijdsverloop"
         '
@@ -1337,7 +1337,7 @@ Partial Public Class frmMain
         Me.TableLayoutSiemenswaarde.Name = "TableLayoutSiemenswaarde"
         Me.TableLayoutSiemenswaarde.RowCount = 1
         Me.TableLayoutSiemenswaarde.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutSiemenswaarde.Size = New System.Drawing.Size(MAXSTARTCOMMUNICATION, 24)
+        Me.TableLayoutSiemenswaarde.Size = New System.Drawing.Size(200, 24)
         Me.TableLayoutSiemenswaarde.TabIndex = 9
         '
         'Label25
@@ -1346,7 +1346,7 @@ Partial Public Class frmMain
         Me.Label25.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Label25.Location = New System.Drawing.Point(60, 0)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(132, MAXLENTX)
+        Me.Label25.Size = New System.Drawing.Size(132, 15)
         Me.Label25.TabIndex = 8
         Me.Label25.Text = "Batterijmeetwaarde"
         '
@@ -1356,7 +1356,7 @@ Partial Public Class frmMain
         Me.Label24.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Label24.Location = New System.Drawing.Point(3, 0)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(51, MAXLENTX)
+        Me.Label24.Size = New System.Drawing.Size(51, 15)
         Me.Label24.TabIndex = 7
         Me.Label24.Text = "Maand"
         '
@@ -1421,7 +1421,7 @@ Partial Public Class frmMain
         Me.InfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HandleidingToolStripMenuItem, Me.InfoToolStripMenuItem1})
         Me.InfoToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Bold)
         Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
-        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(MAXTXBUF, 20)
+        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(40, 20)
         Me.InfoToolStripMenuItem.Text = "Help"
         '
         'HandleidingToolStripMenuItem
@@ -1488,7 +1488,7 @@ Partial Public Class frmMain
         Me.Button1.Location = New System.Drawing.Point(952, 532)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(168, 28)
-        Me.Button1.TabIndex = TIMEMULTIPLYTAMPERTEST
+        Me.Button1.TabIndex = 10
         Me.Button1.Text = "Button1"
         Me.Button1.UseVisualStyleBackColor = True
         Me.Button1.Visible = False
@@ -1538,7 +1538,7 @@ Partial Public Class frmMain
         Me.Button5.Location = New System.Drawing.Point(1012, 588)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(68, 36)
-        Me.Button5.TabIndex = MAXLENTX
+        Me.Button5.TabIndex = 15
         Me.Button5.Text = "Find"
         Me.Button5.UseVisualStyleBackColor = True
         Me.Button5.Visible = False
@@ -1608,7 +1608,7 @@ Partial Public Class frmMain
         Me.lblLaatsteEvenement.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLaatsteEvenement.Location = New System.Drawing.Point(492, 608)
         Me.lblLaatsteEvenement.Name = "lblLaatsteEvenement"
-        Me.lblLaatsteEvenement.Size = New System.Drawing.Size(197, MAXLENTX)
+        Me.lblLaatsteEvenement.Size = New System.Drawing.Size(197, 15)
         Me.lblLaatsteEvenement.TabIndex = 24
         Me.lblLaatsteEvenement.Text = "Laatste evenement staat bovenaan"
         '
