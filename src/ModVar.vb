@@ -299,7 +299,7 @@ Err_Sub:
         foundRows = frmMain.DsBedrijf1.Tables("customer").Select("InstallatieNummer='" & Replace(installatienummer, "'", "''") & "'")
 
         If foundRows.Length = 0 Then
-            If view = 1 Then
+            If view = SCREENFRMMAIN Then
                 frmMain.txtBedrijf.Text = ""
                 frmMain.txtContactpersoon.Text = ""
                 frmMain.txtStraat.Text = ""
@@ -325,7 +325,7 @@ Err_Sub:
 
 
         Else
-            If view = 1 Then
+            If view = SCREENFRMMAIN Then
                 frmMain.txtInstallatienummer.Text = foundRows(0).Item("Installatienummer").ToString
                 frmMain.lblParInstallatienummer.Text = foundRows(0).Item("Installatienummer").ToString
                 frmMain.txtBedrijf.Text = foundRows(0).Item("Bedrijf").ToString
@@ -418,7 +418,7 @@ Err_Sub:
         'search = (1 first)  - (2 next) - (3 prev) - (4 last)
 
         Select Case search
-            Case 1
+            Case FIRSTCOL
                 ' Scans 1 to MAXINSTALLATIENUMMER with one Select per number, so an empty table
                 ' costs 32767 lookups. It returns 0 when no record exists.
                 For i = 1 To MAXINSTALLATIENUMMER
@@ -432,7 +432,7 @@ Err_Sub:
                     End If
 
                 Next i
-            Case 2
+            Case NEXTCOL
                 nummer = nummer + 1
                 For i = nummer To MAXINSTALLATIENUMMER
                     foundRows = frmMain.DsBedrijf1.Tables("customer").Select("InstallatieNummer='" & i & "'")
@@ -446,7 +446,7 @@ Err_Sub:
                 ' Nothing above nummer was found, so the caller keeps its current number. Records
                 ' 3, 7 and 12 with nummer 12 give 12.
                 findInstallatienummer = newnummer
-            Case 3
+            Case PREVCOL
                 If (nummer > 1) Then nummer = nummer - 1
                 ' When nummer is 1 or less it is not decremented, so the backward scan starts at
                 ' nummer itself and can return it. Example: records 3, 7 and 12 with nummer 7 give
@@ -461,7 +461,7 @@ Err_Sub:
 
                 Next
                 findInstallatienummer = newnummer
-            Case 4
+            Case LASTCOL
 
                 ' Keeps overwriting the result, so the highest existing number from nummer upward
                 ' wins. Records 3, 7 and 12 with nummer 7 give 12. With no record from nummer up,

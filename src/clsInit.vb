@@ -43,10 +43,9 @@ Public Class clsInit
     Public Const NL = 1
 
     ''' <summary>
-    ''' The bounds are 0 to 4 and 0 to 100, matching MAXLANGUAGE and MAXMESSAGES. They are
-    ''' literals, so changing a constant does not resize the array.
+    ''' The bounds are 0 to MAXLANGUAGE and 0 to MAXMESSAGES.
     ''' </summary>
-    Public Taallijst(4, 100) As String
+    Public Taallijst(MAXLANGUAGE, MAXMESSAGES) As String
     Public Lang As Integer = NL
 
     ''' <summary>
@@ -54,18 +53,16 @@ Public Class clsInit
     ''' </summary>
     Public Sub New()
 
-        Taallijst(Lang, 1) = ml_string(91, "1 snel driehoek 1.2-2kHz(Strd)")
-        Taallijst(Lang, 2) = ml_string(92, "2 traag driehoek 1.2-2kHz)")
-        Taallijst(Lang, 3) = ml_string(93, "3 snel zaagtand 1.2-2kHz")
-        Taallijst(Lang, 4) = ml_string(94, "4 traag zaagtand 1.2-2kHz")
-        Taallijst(Lang, 5) = ml_string(95, "5 snel driehoek 1.2-4kHz")
-        Taallijst(Lang, 6) = ml_string(98, "6 snel zaagtand 1.2-4kHz")
-        Taallijst(Lang, 7) = ml_string(97, "7 traag zaagtand 1.2-4kKHz")
-        Taallijst(Lang, 8) = ml_string(90, "8 politiesirene")
-        Taallijst(Lang, 9) = ml_string(99, "actief")
-        ' MAXMESSAGES is passed as the message number here, so changing it also changes which
-        ' message this slot asks for.
-        Taallijst(Lang, LNGNONACTIEF) = ml_string(MAXMESSAGES, "niet actief")
+        Taallijst(Lang, LNGSNELDRIEHOEK2KHZ) = ml_string(91, "1 snel driehoek 1.2-2kHz(Strd)")
+        Taallijst(Lang, LNGTRAAGDRIEHOEK2KHZ) = ml_string(92, "2 traag driehoek 1.2-2kHz)")
+        Taallijst(Lang, LNGSNELZAAGTAND2KHZ) = ml_string(93, "3 snel zaagtand 1.2-2kHz")
+        Taallijst(Lang, LNGTRAAGZAAGTAND2KHZ) = ml_string(94, "4 traag zaagtand 1.2-2kHz")
+        Taallijst(Lang, LNGSNELDRIEHOEK4KHZ) = ml_string(95, "5 snel driehoek 1.2-4kHz")
+        Taallijst(Lang, LNGSNELZAAGTAND4KHZ) = ml_string(98, "6 snel zaagtand 1.2-4kHz")
+        Taallijst(Lang, LNGTRAAGZAAGTAND4KHZ) = ml_string(97, "7 traag zaagtand 1.2-4kKHz")
+        Taallijst(Lang, LNGSIRENE) = ml_string(90, "8 politiesirene")
+        Taallijst(Lang, LNGACTIEF) = ml_string(99, "actief")
+        Taallijst(Lang, LNGNONACTIEF) = ml_string(100, "niet actief")
         Taallijst(Lang, LNGACTPROTOCOL1) = ml_string(101, "actief, protocol1")
         Taallijst(Lang, LNGACTPROTOCOL2) = ml_string(102, "actief, protocol2")
         Taallijst(Lang, LNGSEC) = ml_string(103, "elke seconde")
@@ -104,16 +101,16 @@ Public Class clsInit
     Public Sub readLang()
 
 
-        Taallijst(Lang, 1) = ml_string(91, "1 snel driehoek 1.2-2kHz(Strd)")
-        Taallijst(Lang, 2) = ml_string(92, "2 traag driehoek 1.2-2kHz)")
-        Taallijst(Lang, 3) = ml_string(93, "3 snel zaagtand 1.2-2kHz")
-        Taallijst(Lang, 4) = ml_string(94, "4 traag zaagtand 1.2-2kHz")
-        Taallijst(Lang, 5) = ml_string(95, "5 snel driehoek 1.2-4kHz")
-        Taallijst(Lang, 6) = ml_string(98, "6 snel zaagtand 1.2-4kHz")
-        Taallijst(Lang, 7) = ml_string(97, "7 traag zaagtand 1.2-4kKHz")
-        Taallijst(Lang, 8) = ml_string(90, "8 politiesirene")
-        Taallijst(Lang, 9) = ml_string(99, "actief")
-        Taallijst(Lang, LNGNONACTIEF) = ml_string(MAXMESSAGES, "niet actief")
+        Taallijst(Lang, LNGSNELDRIEHOEK2KHZ) = ml_string(91, "1 snel driehoek 1.2-2kHz(Strd)")
+        Taallijst(Lang, LNGTRAAGDRIEHOEK2KHZ) = ml_string(92, "2 traag driehoek 1.2-2kHz)")
+        Taallijst(Lang, LNGSNELZAAGTAND2KHZ) = ml_string(93, "3 snel zaagtand 1.2-2kHz")
+        Taallijst(Lang, LNGTRAAGZAAGTAND2KHZ) = ml_string(94, "4 traag zaagtand 1.2-2kHz")
+        Taallijst(Lang, LNGSNELDRIEHOEK4KHZ) = ml_string(95, "5 snel driehoek 1.2-4kHz")
+        Taallijst(Lang, LNGSNELZAAGTAND4KHZ) = ml_string(98, "6 snel zaagtand 1.2-4kHz")
+        Taallijst(Lang, LNGTRAAGZAAGTAND4KHZ) = ml_string(97, "7 traag zaagtand 1.2-4kKHz")
+        Taallijst(Lang, LNGSIRENE) = ml_string(90, "8 politiesirene")
+        Taallijst(Lang, LNGACTIEF) = ml_string(99, "actief")
+        Taallijst(Lang, LNGNONACTIEF) = ml_string(100, "niet actief")
         Taallijst(Lang, LNGACTPROTOCOL1) = ml_string(101, "actief, protocol1")
         Taallijst(Lang, LNGACTPROTOCOL2) = ml_string(102, "actief, protocol2")
         Taallijst(Lang, LNGSEC) = ml_string(103, "elke seconde")

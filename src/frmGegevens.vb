@@ -6,10 +6,10 @@ Public Class frmGegevens
     Public CheckTimeFormat As clsCheckTimeFormat
     Private nInstallatienummer As Integer = 0
     ''' <summary>
-    ''' Declared with upper bound 128, so indices 0 to 128 exist; only 2 to MAXSIEMENSWAARDE are
-    ''' filled and shown, leaving 0 and 1 unused.
+    ''' Declared with upper bound MAXSIEMENSWAARDE, so indices 0 to 128 exist; only 2 to
+    ''' MAXSIEMENSWAARDE are filled and shown, leaving 0 and 1 unused.
     ''' </summary>
-    Private SiemensWaarde(128) As Integer
+    Private SiemensWaarde(MAXSIEMENSWAARDE) As Integer
 
 
     Private Sub ml_UpdateControls()
@@ -93,8 +93,8 @@ Public Class frmGegevens
 
         ' The number that is returned becomes the current installation, and it is written back to
         ' the text box after loading, so the box shows the number that was actually loaded.
-        nInstallatienummer = findInstallatienummer(1, nInstallatienummer)
-        findcustomer(2, nInstallatienummer)
+        nInstallatienummer = findInstallatienummer(FIRSTCOL, nInstallatienummer)
+        findcustomer(SCREENFRMGEGEVENS, nInstallatienummer)
         visualevenement()
         txtInstallatienummer.Text = nInstallatienummer
 
@@ -102,8 +102,8 @@ Public Class frmGegevens
 
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
 
-        nInstallatienummer = findInstallatienummer(1, nInstallatienummer)
-        findcustomer(2, nInstallatienummer)
+        nInstallatienummer = findInstallatienummer(FIRSTCOL, nInstallatienummer)
+        findcustomer(SCREENFRMGEGEVENS, nInstallatienummer)
         visualevenement()
         txtInstallatienummer.Text = nInstallatienummer
 
@@ -111,8 +111,8 @@ Public Class frmGegevens
 
     Private Sub btnPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevious.Click
 
-        nInstallatienummer = findInstallatienummer(3, nInstallatienummer)
-        findcustomer(2, nInstallatienummer)
+        nInstallatienummer = findInstallatienummer(PREVCOL, nInstallatienummer)
+        findcustomer(SCREENFRMGEGEVENS, nInstallatienummer)
         visualevenement()
         txtInstallatienummer.Text = nInstallatienummer
 
@@ -120,8 +120,8 @@ Public Class frmGegevens
 
     Private Sub BtnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnd.Click
 
-        nInstallatienummer = findInstallatienummer(4, nInstallatienummer)
-        findcustomer(2, nInstallatienummer)
+        nInstallatienummer = findInstallatienummer(LASTCOL, nInstallatienummer)
+        findcustomer(SCREENFRMGEGEVENS, nInstallatienummer)
         visualevenement()
         txtInstallatienummer.Text = nInstallatienummer
 
@@ -132,7 +132,7 @@ Public Class frmGegevens
         ' The "00000" mask allows at most five digits, so the highest number that can be entered
         ' is 99999. An empty box searches for 0.
         nInstallatienummer = Val(txtInstallatienummer.Text)
-        findcustomer(2, nInstallatienummer)
+        findcustomer(SCREENFRMGEGEVENS, nInstallatienummer)
         visualevenement()
         txtInstallatienummer.Text = nInstallatienummer
 
@@ -344,8 +344,8 @@ errhdl:
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
 
-        nInstallatienummer = findInstallatienummer(2, nInstallatienummer)
-        findcustomer(2, nInstallatienummer)
+        nInstallatienummer = findInstallatienummer(NEXTCOL, nInstallatienummer)
+        findcustomer(SCREENFRMGEGEVENS, nInstallatienummer)
         visualevenement()
         txtInstallatienummer.Text = nInstallatienummer
 

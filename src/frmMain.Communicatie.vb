@@ -74,17 +74,17 @@ Partial Public Class frmMain
             ' While idle, a new session starts whenever nRetryCount reaches 0 and then it reloads
             ' to 10, giving one start per 10 ticks. In any other state, reaching 0 abandons the
             ' session back to idle. Nacks lower the same counter.
-            If nCommStatus = 0 Then
+            If nCommStatus = STARTNOTHING Then
                 nRetryCount = nRetryCount - 1
                 If nRetryCount <= 0 Then
-                    nCommStatus = 0
+                    nCommStatus = STARTNOTHING
                     StartTransmitting()
                     nRetryCount = 10
                 End If
             Else
                 nRetryCount = nRetryCount - 1
                 If nRetryCount <= 0 Then
-                    nCommStatus = 0
+                    nCommStatus = STARTNOTHING
                 End If
             End If
             If ToolStripProgressBarCom.Visible Then
@@ -165,7 +165,7 @@ SetSerialError:
         Me.bStatusCom = False
     End Sub
     Public Sub StartTransmitting()
-        nCommStatus = 1
+        nCommStatus = STARTCOMMUNICATION
     End Sub
     ''' <summary>
     ''' A first send sets up a fresh attempt with 3 retries. While busy, only a pending retransmit
@@ -177,7 +177,7 @@ SetSerialError:
             Me.SerialPort.RtsEnable = True
             Me.bSerBusy = True
             Me.bRetransmit = False
-            Me.nRetryCount = 3
+            Me.nRetryCount = MAXRETRY
             Me.nTimeOut = MaxTimeout
             Me.nRxCount = 0
         ElseIf Me.bRetransmit = True Then
@@ -195,7 +195,7 @@ SetSerialError:
             Me.SerialPort.Write(SERSYNCSTART)
             Me.bSerBusy = True
             Me.bRetransmit = False
-            Me.nRetryCount = 3
+            Me.nRetryCount = MAXRETRY
             Me.nTimeOut = MaxTimeout
             Me.nRxCount = 0
         ElseIf Me.bRetransmit = True Then
@@ -218,7 +218,7 @@ SetSerialError:
             Me.SerialPort.Write(Me.serTxBuf, 1, txCount)
             Me.bSerBusy = True
             Me.bRetransmit = False
-            Me.nRetryCount = 3
+            Me.nRetryCount = MAXRETRY
             Me.nTimeOut = MaxTimeout
             Me.nRxCount = 0
         ElseIf Me.bRetransmit = True Then
@@ -251,12 +251,12 @@ SetSerialError:
     Public Sub SendAck()
         On Error Resume Next
         Me.SerialPort.RtsEnable = True
-        Me.SerialPort.Write("o")
+        Me.SerialPort.Write(SERACK)
     End Sub
     Public Sub sendNack()
         On Error Resume Next
         Me.SerialPort.RtsEnable = True
-        Me.SerialPort.Write("!")
+        Me.SerialPort.Write(SERNACK)
     End Sub
     Public Sub ClearInStelling()
         Me.InstelSirene.Siemenstest = False
@@ -272,7 +272,7 @@ SetSerialError:
         Dim HexChar(3) As Char
         Dim BytChar(3) As Byte
 
-        serTxBuf(0) = 15
+        serTxBuf(0) = MAXLENTX
         serTxBuf(1) = InstelSirene.Sirenetoon
         ' Minutes to device units at 11520 per minute. Anything above five minutes (57600) is sent
         ' as 65500, which keeps the value within 16 bits; six minutes would be 69120.
@@ -437,14 +437,14 @@ SetSerialError:
         ' minutes, up to 46080 becomes 4, up to 57600 becomes 5, and 65500 or more becomes the
         ' clamped six-minute value. Values below 28800 or from 57601 to 65499 pass unchanged.
         ' Example: 40000 becomes 46080, which is 4 minutes.
-        If Dectemp >= 28800 And Dectemp <= 34560 Then
-            Dectemp = 34560
-        ElseIf Dectemp > 34560 And Dectemp <= 46080 Then
-            Dectemp = 46080
-        ElseIf Dectemp > 46080 And Dectemp <= 57600 Then
-            Dectemp = 57600
-        ElseIf Dectemp >= 65500 Then
-            Dectemp = 65500
+        If Dectemp >= 28800 And Dectemp <= SIRENETIJDDRIEMIN Then
+            Dectemp = SIRENETIJDDRIEMIN
+        ElseIf Dectemp > SIRENETIJDDRIEMIN And Dectemp <= SIRENETIJDVIERMIN Then
+            Dectemp = SIRENETIJDVIERMIN
+        ElseIf Dectemp > SIRENETIJDVIERMIN And Dectemp <= SIRENETIJDVIJFMIN Then
+            Dectemp = SIRENETIJDVIJFMIN
+        ElseIf Dectemp >= SIRENETIJDZESMIN Then
+            Dectemp = SIRENETIJDZESMIN
         End If
 
         IngesteldSirene.Sirenetijd = Dectemp / TIMEMULTIPLY
@@ -571,8 +571,8 @@ SetSerialError:
     Public Sub ProcessRxTable()
         ' The state advances before the checksum is compared, so after a nack the next complete
         ' frame is handled as the following table, not as a resend.
-        If nCommStatus = 4 Then
-            nCommStatus = 5
+        If nCommStatus = STARTRXTABLE1 Then
+            nCommStatus = STARTRXTABLE2
             nRxCount = 0
             ' Table1 checksum covers indices 1..256 and sits at 257; the length byte at index 0 is
             ' not part of it.
@@ -584,10 +584,10 @@ SetSerialError:
             Else
                 sendNack()
             End If
-        ElseIf nCommStatus = 5 Then
-            nCommStatus = 6
+        ElseIf nCommStatus = STARTRXTABLE2 Then
+            nCommStatus = STARTTXTABLE
             nRxCount = 0
-            If GetChecksum(serRxBuf, 30) = serRxBuf(31) Then
+            If GetChecksum(serRxBuf, MAXLENGTHTABLE2) = serRxBuf(MAXLENGTHTABLE2 + 1) Then
                 Call ProcessTable2()
                 SendAck()
             Else
@@ -602,7 +602,7 @@ SetSerialError:
             ' A length byte cannot hold 257, so 255 marks Table1: 256 data bytes plus a checksum,
             ' filling indices 0..257. Any other length n means n data bytes plus one checksum,
             ' e.g. 30 fills indices 0..31.
-            If nMaxRxLength = 255 Then
+            If nMaxRxLength = MAXLENGTHTABLE1 Then
                 nMaxRxLength = nMaxRxLength + 2
             Else
                 nMaxRxLength = nMaxRxLength + 1
@@ -629,51 +629,51 @@ SetSerialError:
         ' In states 4 and 5 a table is being received, so 'j', 'o' and '!' are ordinary data bytes
         ' there and go to the byte collector instead of being read as handshake signals.
         Select Case rxchar
-            Case "j"c
-                If Me.nCommStatus = 4 Or Me.nCommStatus = 5 Then
-                    nDeviceError = 2
+            Case SERSTARTEN
+                If Me.nCommStatus = STARTRXTABLE1 Or Me.nCommStatus = STARTRXTABLE2 Then
+                    nDeviceError = MAXTIMEOUTERROR
                     Call ProcessRxBytes(rxchar)
                 Else
                     ' Outside a table transfer, 'j' is acknowledged and restarts the handshake at
                     ' state 2 whatever the previous state was.
-                    If Me.nCommStatus = 0 Then
-                        Me.nCommStatus = 2
+                    If Me.nCommStatus = STARTNOTHING Then
+                        Me.nCommStatus = STARTSERIAL
                         Call SendAck()
-                        nDeviceError = 2
+                        nDeviceError = MAXTIMEOUTERROR
                     Else
                         Call SendAck()
-                        Me.nCommStatus = 2
-                        nDeviceError = 2
+                        Me.nCommStatus = STARTSERIAL
+                        nDeviceError = MAXTIMEOUTERROR
                     End If
                 End If
                 bDeviceError = False
 
 
-            Case "o"c
-                If Me.nCommStatus = 4 Or Me.nCommStatus = 5 Then
+            Case SERACK
+                If Me.nCommStatus = STARTRXTABLE1 Or Me.nCommStatus = STARTRXTABLE2 Then
                     Call ProcessRxBytes(rxchar)
                 Else
                     ' An ack advances the handshake: 1 or 2 to 3, 3 to 4 (receive Table1), 6 back
                     ' to idle after the parameter frame. bSerBusy is released so the next send can
                     ' go out.
-                    If Me.nCommStatus = 1 Then
-                        Me.nCommStatus = 3
-                    ElseIf Me.nCommStatus = 2 Then
-                        Me.nCommStatus = 3
-                    ElseIf Me.nCommStatus = 6 Then
-                        Me.nCommStatus = 0
-                    ElseIf Me.nCommStatus = 3 Then
-                        Me.nCommStatus = 4
+                    If Me.nCommStatus = STARTCOMMUNICATION Then
+                        Me.nCommStatus = STARTSYNC
+                    ElseIf Me.nCommStatus = STARTSERIAL Then
+                        Me.nCommStatus = STARTSYNC
+                    ElseIf Me.nCommStatus = STARTTXTABLE Then
+                        Me.nCommStatus = STARTNOTHING
+                    ElseIf Me.nCommStatus = STARTSYNC Then
+                        Me.nCommStatus = STARTRXTABLE1
                     End If
                     Me.bSerBusy = False
-                    If Me.nCommStatus > 6 Then
+                    If Me.nCommStatus > STARTTXTABLE Then
                         Call ClearTest()
-                        Me.nCommStatus = 0
+                        Me.nCommStatus = STARTNOTHING
                     End If
                 End If
                 bDeviceError = False
-            Case "!"c
-                If Me.nCommStatus = 4 Or Me.nCommStatus = 5 Then
+            Case SERNACK
+                If Me.nCommStatus = STARTRXTABLE1 Or Me.nCommStatus = STARTRXTABLE2 Then
                     Call ProcessRxBytes(rxchar)
                 Else
                     ' A nack marks a resend; once nRetryCount reaches 0 the session drops back to
@@ -681,7 +681,7 @@ SetSerialError:
                     Me.nRetryCount = Me.nRetryCount - 1
                     Me.bRetransmit = True
                     If Me.nRetryCount <= 0 Then
-                        Me.nCommStatus = 0
+                        Me.nCommStatus = STARTNOTHING
                         Me.bSerBusy = False
                         Me.bRetransmit = False
                     End If
@@ -697,17 +697,17 @@ SetSerialError:
     ''' </summary>
     Public Sub TransmitSerial()
         Select Case Me.nCommStatus
-            Case 0
-            Case 1
-                Me.nCommStatus = 2
-            Case 2
+            Case STARTNOTHING
+            Case STARTCOMMUNICATION
+                Me.nCommStatus = STARTSERIAL
+            Case STARTSERIAL
                 Call SetStartSerial()
-            Case 3
+            Case STARTSYNC
                 Call SetStartSync()
                 Me.nRxCount = 0
-            Case 4
-            Case 5
-            Case 6
+            Case STARTRXTABLE1
+            Case STARTRXTABLE2
+            Case STARTTXTABLE
                 Call SetTxTable()
         End Select
     End Sub

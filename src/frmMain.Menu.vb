@@ -142,7 +142,7 @@ Partial Public Class frmMain
 
             ' Customers must be loaded before the lookup by installation number can find a match.
             Call readCustomerXML()
-            Call findcustomer(1, txtInstallatienummer.Text)
+            Call findcustomer(SCREENFRMMAIN, txtInstallatienummer.Text)
 
             Dim strCom As String
             strCom = ml_string(165, "ComPoort is gesloten")

@@ -110,7 +110,7 @@ Partial Public Class frmMain
             chkBatterijTest.Checked = False
         End If
         txtInstallatienummer.Text = InstelSirene.Installatienummer
-        ModVar.findcustomer(1, txtInstallatienummer.Text)
+        ModVar.findcustomer(SCREENFRMMAIN, txtInstallatienummer.Text)
         ' findcustomer refills the event texts from Customer.xml; a forced redraw puts the events
         ' just read back in them.
         visualEvenement(True)

@@ -8,7 +8,7 @@ Public Class frmTryEvenement
         Dim i As Integer
 
         LstEvenementen.Items.Clear()
-        For i = 1 To 32
+        For i = 1 To frmMain.MAXEVENEMENT
             s = Format(i, "00") + Space(2)
             ' The number patterns come from resources 169 and 26, so a translation file can change
             ' the column widths.
