@@ -31,17 +31,17 @@ Public Class frmAdvanced
         cmbRemote.Items.Clear()
         cmbBatterijtestfrequentie.Items.Clear()
 
-        cmbRemote.Items.Add(frmMain.Init(10))
-        cmbRemote.Items.Add(frmMain.Init(11))
-        cmbRemote.Items.Add(frmMain.Init(12))
+        cmbRemote.Items.Add(frmMain.Init(clsInit.LNGNONACTIEF))
+        cmbRemote.Items.Add(frmMain.Init(clsInit.LNGACTPROTOCOL1))
+        cmbRemote.Items.Add(frmMain.Init(clsInit.LNGACTPROTOCOL2))
 
         cmbBatterijfoutdetectie.Items.Add(ml_string(234, "Niet actief"))
         cmbBatterijfoutdetectie.Items.Add(ml_string(233, "Actief"))
 
-        cmbBatterijtestfrequentie.Items.Add(frmMain.Init(13))
-        cmbBatterijtestfrequentie.Items.Add(frmMain.Init(14))
-        cmbBatterijtestfrequentie.Items.Add(frmMain.Init(15))
-        cmbBatterijtestfrequentie.Items.Add(frmMain.Init(16))
+        cmbBatterijtestfrequentie.Items.Add(frmMain.Init(clsInit.LNGSEC))
+        cmbBatterijtestfrequentie.Items.Add(frmMain.Init(clsInit.LNGMIN))
+        cmbBatterijtestfrequentie.Items.Add(frmMain.Init(clsInit.LNGUUR))
+        cmbBatterijtestfrequentie.Items.Add(frmMain.Init(clsInit.LNGDAG))
 
         cmbPolariteit.Items.Add(ml_string(231, "Positief"))
         cmbPolariteit.Items.Add(ml_string(232, "Negatief"))

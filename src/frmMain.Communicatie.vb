@@ -713,36 +713,36 @@ SetSerialError:
     End Sub
     Private Sub ml_UpdateCurrentCmd()
         Init.readLang()
-        Me.Text = Init(50)
-        Me.lblBedrijf.Text = Init(51)
-        Me.lblContactPersoon.Text = Init(52)
-        Me.lblStraat.Text = Init(53)
-        Me.lblPostCode.Text = Init(54)
-        Me.lblOnderhoudstechnieker.Text = Init(55)
-        Me.lblReferentie.Text = Init(56)
-        Me.lblNummer.Text = Init(57)
-        Me.lblGemeente.Text = Init(58)
-        Me.lblDatumOnderhoud.Text = Init(59)
-        Me.lblReferentienummer.Text = Init(60)
+        Me.Text = Init(clsInit.LNGINTEL)
+        Me.lblBedrijf.Text = Init(clsInit.LNGBEDRIJF)
+        Me.lblContactPersoon.Text = Init(clsInit.LNGCONTACT)
+        Me.lblStraat.Text = Init(clsInit.LNGSTRAAT)
+        Me.lblPostCode.Text = Init(clsInit.LNGPOSTCODE)
+        Me.lblOnderhoudstechnieker.Text = Init(clsInit.LNGONDERHOUD)
+        Me.lblReferentie.Text = Init(clsInit.LNGREF)
+        Me.lblNummer.Text = Init(clsInit.LNGNR)
+        Me.lblGemeente.Text = Init(clsInit.LNGGEMEENTE)
+        Me.lblDatumOnderhoud.Text = Init(clsInit.LNGDATUM)
+        Me.lblReferentienummer.Text = Init(clsInit.LNGREFER)
 
 
-        Me.chkBatterijTest.Text = Init(10)
-        Me.chkSiemensMeting.Text = Init(10)
-        Me.chkHoldoffmeting.Text = Init(10)
-        Me.chkGeluidsTest.Text = Init(10)
-        Me.chkTampertest.Text = Init(10)
+        Me.chkBatterijTest.Text = Init(clsInit.LNGNONACTIEF)
+        Me.chkSiemensMeting.Text = Init(clsInit.LNGNONACTIEF)
+        Me.chkHoldoffmeting.Text = Init(clsInit.LNGNONACTIEF)
+        Me.chkGeluidsTest.Text = Init(clsInit.LNGNONACTIEF)
+        Me.chkTampertest.Text = Init(clsInit.LNGNONACTIEF)
 
         Me.cmbSireneToon.Items.Clear()
-        Me.cmbSireneToon.Items.Add(Init(1))
-        Me.cmbSireneToon.Items.Add(Init(2))
-        Me.cmbSireneToon.Items.Add(Init(3))
-        Me.cmbSireneToon.Items.Add(Init(4))
-        Me.cmbSireneToon.Items.Add(Init(5))
-        Me.cmbSireneToon.Items.Add(Init(6))
-        Me.cmbSireneToon.Items.Add(Init(7))
+        Me.cmbSireneToon.Items.Add(Init(clsInit.LNGSNELDRIEHOEK2KHZ))
+        Me.cmbSireneToon.Items.Add(Init(clsInit.LNGTRAAGDRIEHOEK2KHZ))
+        Me.cmbSireneToon.Items.Add(Init(clsInit.LNGSNELZAAGTAND2KHZ))
+        Me.cmbSireneToon.Items.Add(Init(clsInit.LNGTRAAGZAAGTAND2KHZ))
+        Me.cmbSireneToon.Items.Add(Init(clsInit.LNGSNELDRIEHOEK4KHZ))
+        Me.cmbSireneToon.Items.Add(Init(clsInit.LNGSNELZAAGTAND4KHZ))
+        Me.cmbSireneToon.Items.Add(Init(clsInit.LNGTRAAGZAAGTAND4KHZ))
         ' The eighth tone is offered only when bPassword is already true at the time this runs.
         If bPassword = True Then
-            Me.cmbSireneToon.Items.Add(Init(8))
+            Me.cmbSireneToon.Items.Add(Init(clsInit.LNGSIRENE))
         End If
         Me.cmbPolariteit.Items.Clear()
         Me.cmbPolariteit.Items.Add(ml_string(231, "Positief"))
@@ -751,43 +751,43 @@ SetSerialError:
         Me.cmbGebalanceerd.Items.Add(ml_string(233, "Actief"))
         Me.cmbGebalanceerd.Items.Add(ml_string(234, "Niet actief"))
         Me.cmbRemote.Items.Clear()
-        Me.cmbRemote.Items.Add(Init(10))
-        Me.cmbRemote.Items.Add(Init(11))
-        Me.cmbRemote.Items.Add(Init(12))
+        Me.cmbRemote.Items.Add(Init(clsInit.LNGNONACTIEF))
+        Me.cmbRemote.Items.Add(Init(clsInit.LNGACTPROTOCOL1))
+        Me.cmbRemote.Items.Add(Init(clsInit.LNGACTPROTOCOL2))
         Me.cmbBatterijtestfrequentie.Items.Clear()
-        Me.cmbBatterijtestfrequentie.Items.Add(Init(13))
-        Me.cmbBatterijtestfrequentie.Items.Add(Init(14))
-        Me.cmbBatterijtestfrequentie.Items.Add(Init(15))
-        Me.cmbBatterijtestfrequentie.Items.Add(Init(16))
+        Me.cmbBatterijtestfrequentie.Items.Add(Init(clsInit.LNGSEC))
+        Me.cmbBatterijtestfrequentie.Items.Add(Init(clsInit.LNGMIN))
+        Me.cmbBatterijtestfrequentie.Items.Add(Init(clsInit.LNGUUR))
+        Me.cmbBatterijtestfrequentie.Items.Add(Init(clsInit.LNGDAG))
     End Sub
     Private Sub ml_UpdateCurrentControls()
 
         If chkSiemensMeting.Checked = True Then
-            Me.chkSiemensMeting.Text = Init(9)
+            Me.chkSiemensMeting.Text = Init(clsInit.LNGACTIEF)
         Else
-            Me.chkSiemensMeting.Text = Init(10)
+            Me.chkSiemensMeting.Text = Init(clsInit.LNGNONACTIEF)
         End If
         If chkHoldoffmeting.Checked = True Then
-            Me.chkHoldoffmeting.Text = Init(9)
+            Me.chkHoldoffmeting.Text = Init(clsInit.LNGACTIEF)
         Else
-            Me.chkHoldoffmeting.Text = Init(10)
+            Me.chkHoldoffmeting.Text = Init(clsInit.LNGNONACTIEF)
         End If
 
         If chkGeluidsTest.Checked = True Then
-            Me.chkGeluidsTest.Text = Init(9)
+            Me.chkGeluidsTest.Text = Init(clsInit.LNGACTIEF)
         Else
-            Me.chkGeluidsTest.Text = Init(10)
+            Me.chkGeluidsTest.Text = Init(clsInit.LNGNONACTIEF)
         End If
 
         If chkTampertest.Checked = True Then
-            Me.chkTampertest.Text = Init(9)
+            Me.chkTampertest.Text = Init(clsInit.LNGACTIEF)
         Else
-            Me.chkTampertest.Text = Init(10)
+            Me.chkTampertest.Text = Init(clsInit.LNGNONACTIEF)
         End If
         If chkBatterijTest.Checked = True Then
-            Me.chkBatterijTest.Text = Init(9)
+            Me.chkBatterijTest.Text = Init(clsInit.LNGACTIEF)
         Else
-            Me.chkBatterijTest.Text = Init(10)
+            Me.chkBatterijTest.Text = Init(clsInit.LNGNONACTIEF)
         End If
     End Sub
     Private Sub ml_UpdateControls()

@@ -13,7 +13,7 @@ Partial Public Class frmMain
 
         ' Activation can happen many times, so the Contains check keeps the password-only tone
         ' from being added more than once.
-        If bPassword AndAlso Not cmbSireneToon.Items.Contains(Init(8)) Then cmbSireneToon.Items.Add(Init(8))
+        If bPassword AndAlso Not cmbSireneToon.Items.Contains(Init(clsInit.LNGSIRENE)) Then cmbSireneToon.Items.Add(Init(clsInit.LNGSIRENE))
 
 	End Sub
 	
@@ -56,34 +56,34 @@ Partial Public Class frmMain
             SplashScreen1.ShowDialog()
 
             ' Varible initialisation
-            .Text = Init(50)
-            .lblBedrijf.Text = Init(51)
-            .lblContactPersoon.Text = Init(52)
-            .lblStraat.Text = Init(53)
-            .lblPostCode.Text = Init(54)
-            .lblOnderhoudstechnieker.Text = Init(55)
-            .lblReferentie.Text = Init(56)
-            .lblNummer.Text = Init(57)
-            .lblGemeente.Text = Init(58)
-            .lblDatumOnderhoud.Text = Init(59)
-            .lblReferentienummer.Text = Init(60)
-            .chkBatterijTest.Text = Init(10)
-            .chkSiemensMeting.Text = Init(10)
-            .chkHoldoffmeting.Text = Init(10)
-            .chkGeluidsTest.Text = Init(10)
-            .chkTampertest.Text = Init(10)
+            .Text = Init(clsInit.LNGINTEL)
+            .lblBedrijf.Text = Init(clsInit.LNGBEDRIJF)
+            .lblContactPersoon.Text = Init(clsInit.LNGCONTACT)
+            .lblStraat.Text = Init(clsInit.LNGSTRAAT)
+            .lblPostCode.Text = Init(clsInit.LNGPOSTCODE)
+            .lblOnderhoudstechnieker.Text = Init(clsInit.LNGONDERHOUD)
+            .lblReferentie.Text = Init(clsInit.LNGREF)
+            .lblNummer.Text = Init(clsInit.LNGNR)
+            .lblGemeente.Text = Init(clsInit.LNGGEMEENTE)
+            .lblDatumOnderhoud.Text = Init(clsInit.LNGDATUM)
+            .lblReferentienummer.Text = Init(clsInit.LNGREFER)
+            .chkBatterijTest.Text = Init(clsInit.LNGNONACTIEF)
+            .chkSiemensMeting.Text = Init(clsInit.LNGNONACTIEF)
+            .chkHoldoffmeting.Text = Init(clsInit.LNGNONACTIEF)
+            .chkGeluidsTest.Text = Init(clsInit.LNGNONACTIEF)
+            .chkTampertest.Text = Init(clsInit.LNGNONACTIEF)
 
             ' init sireneToon
-            .cmbSireneToon.Items.Add(Init(1))
-            .cmbSireneToon.Items.Add(Init(2))
-            .cmbSireneToon.Items.Add(Init(3))
-            .cmbSireneToon.Items.Add(Init(4))
-            .cmbSireneToon.Items.Add(Init(5))
-            .cmbSireneToon.Items.Add(Init(6))
-            .cmbSireneToon.Items.Add(Init(7))
+            .cmbSireneToon.Items.Add(Init(clsInit.LNGSNELDRIEHOEK2KHZ))
+            .cmbSireneToon.Items.Add(Init(clsInit.LNGTRAAGDRIEHOEK2KHZ))
+            .cmbSireneToon.Items.Add(Init(clsInit.LNGSNELZAAGTAND2KHZ))
+            .cmbSireneToon.Items.Add(Init(clsInit.LNGTRAAGZAAGTAND2KHZ))
+            .cmbSireneToon.Items.Add(Init(clsInit.LNGSNELDRIEHOEK4KHZ))
+            .cmbSireneToon.Items.Add(Init(clsInit.LNGSNELZAAGTAND4KHZ))
+            .cmbSireneToon.Items.Add(Init(clsInit.LNGTRAAGZAAGTAND4KHZ))
             ' This is the same item frmMain_Activated adds, and that handler guards against a
             ' duplicate.
-            If (bPassword) Then .cmbSireneToon.Items.Add(Init(8))
+            If (bPassword) Then .cmbSireneToon.Items.Add(Init(clsInit.LNGSIRENE))
 
             ' Init Polariteit
             .cmbPolariteit.Items.Add(ml_string(231, "Positief"))
@@ -93,15 +93,15 @@ Partial Public Class frmMain
             .cmbGebalanceerd.Items.Add(ml_string(234, "Niet actief"))
 
             ' Init Remote
-            .cmbRemote.Items.Add(Init(10))
-            .cmbRemote.Items.Add(Init(11))
-            .cmbRemote.Items.Add(Init(12))
+            .cmbRemote.Items.Add(Init(clsInit.LNGNONACTIEF))
+            .cmbRemote.Items.Add(Init(clsInit.LNGACTPROTOCOL1))
+            .cmbRemote.Items.Add(Init(clsInit.LNGACTPROTOCOL2))
 
             ' Init Batterijtestfrequentie
-            .cmbBatterijtestfrequentie.Items.Add(Init(13))
-            .cmbBatterijtestfrequentie.Items.Add(Init(14))
-            .cmbBatterijtestfrequentie.Items.Add(Init(15))
-            .cmbBatterijtestfrequentie.Items.Add(Init(16))
+            .cmbBatterijtestfrequentie.Items.Add(Init(clsInit.LNGSEC))
+            .cmbBatterijtestfrequentie.Items.Add(Init(clsInit.LNGMIN))
+            .cmbBatterijtestfrequentie.Items.Add(Init(clsInit.LNGUUR))
+            .cmbBatterijtestfrequentie.Items.Add(Init(clsInit.LNGDAG))
 
             ' Init Variables with standard values
             .cmbSireneToon.SelectedItem = 1

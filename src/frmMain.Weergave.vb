@@ -139,9 +139,9 @@ Partial Public Class frmMain
         End Select
 
         If IngesteldSirene.Batterijtest Then
-            lblParBatterijtest.Text = Init(9)
+            lblParBatterijtest.Text = Init(clsInit.LNGACTIEF)
         Else
-            lblParBatterijtest.Text = Init(10)
+            lblParBatterijtest.Text = Init(clsInit.LNGNONACTIEF)
 
         End If
         lblParInstallatienummer.Text = IngesteldSirene.Installatienummer.ToString()
@@ -159,14 +159,14 @@ Partial Public Class frmMain
         lblParHoldoffMeting.Text = UHoldoff(IngesteldSirene.Holdoffmeting) + "V"
 
         If IngesteldSirene.Geluidstest Then
-            lblGeluidsTest.Text = Init(9)
+            lblGeluidsTest.Text = Init(clsInit.LNGACTIEF)
         Else
-            lblGeluidsTest.Text = Init(10)
+            lblGeluidsTest.Text = Init(clsInit.LNGNONACTIEF)
         End If
         If IngesteldSirene.Tampertest Then
-            lblTampertest.Text = Init(9)
+            lblTampertest.Text = Init(clsInit.LNGACTIEF)
         Else
-            lblTampertest.Text = Init(10)
+            lblTampertest.Text = Init(clsInit.LNGNONACTIEF)
         End If
         lblFirmWareVersie.Text = IngesteldSirene.Firmware.ToString()
         ' The siren type comes from the firmware number modulo 5. For example, firmware 23 gives 3
@@ -184,11 +184,11 @@ Partial Public Class frmMain
         End Select
         Select Case IngesteldSirene.RemoteTestActiveren
             Case 0 'niet actief
-                lblRemoteTest.Text = Init(10)
+                lblRemoteTest.Text = Init(clsInit.LNGNONACTIEF)
             Case 1
-                lblRemoteTest.Text = Init(11)
+                lblRemoteTest.Text = Init(clsInit.LNGACTPROTOCOL1)
             Case 2
-                lblRemoteTest.Text = Init(12)
+                lblRemoteTest.Text = Init(clsInit.LNGACTPROTOCOL2)
             Case Else
                 lblRemoteTest.Text = ml_string(235, "Niet gekend")
         End Select
@@ -199,13 +199,13 @@ Partial Public Class frmMain
 
         Select Case IngesteldSirene.Batterijtestfrequentie
             Case 1
-                lblBatterijtestfrequentie.Text = Init(13)
+                lblBatterijtestfrequentie.Text = Init(clsInit.LNGSEC)
             Case 2
-                lblBatterijtestfrequentie.Text = Init(14)
+                lblBatterijtestfrequentie.Text = Init(clsInit.LNGMIN)
             Case 3
-                lblBatterijtestfrequentie.Text = Init(15)
+                lblBatterijtestfrequentie.Text = Init(clsInit.LNGUUR)
             Case 4
-                lblBatterijtestfrequentie.Text = Init(16)
+                lblBatterijtestfrequentie.Text = Init(clsInit.LNGDAG)
             Case Else
                 lblBatterijtestfrequentie.Text = ml_string(235, "Niet gekend")
 
@@ -662,9 +662,9 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub chkSiemensMeting_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSiemensMeting.CheckedChanged
         If chkSiemensMeting.Checked Then
-            chkSiemensMeting.Text = Init(9)
+            chkSiemensMeting.Text = Init(clsInit.LNGACTIEF)
         Else
-            chkSiemensMeting.Text = Init(10)
+            chkSiemensMeting.Text = Init(clsInit.LNGNONACTIEF)
 
 
         End If
@@ -672,25 +672,25 @@ Partial Public Class frmMain
 
     Private Sub chkHoldoffmeting_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkHoldoffmeting.CheckedChanged
         If chkHoldoffmeting.Checked Then
-            chkHoldoffmeting.Text = Init(9)
+            chkHoldoffmeting.Text = Init(clsInit.LNGACTIEF)
         Else
-            chkHoldoffmeting.Text = Init(10)
+            chkHoldoffmeting.Text = Init(clsInit.LNGNONACTIEF)
         End If
     End Sub
 
     Private Sub chkGeluidsTest_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkGeluidsTest.CheckedChanged
         If chkGeluidsTest.Checked Then
-            chkGeluidsTest.Text = Init(9)
+            chkGeluidsTest.Text = Init(clsInit.LNGACTIEF)
         Else
-            chkGeluidsTest.Text = Init(10)
+            chkGeluidsTest.Text = Init(clsInit.LNGNONACTIEF)
         End If
     End Sub
 
     Private Sub chkTampertest_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkTampertest.CheckedChanged
         If chkTampertest.Checked Then
-            chkTampertest.Text = Init(9)
+            chkTampertest.Text = Init(clsInit.LNGACTIEF)
         Else
-            chkTampertest.Text = Init(10)
+            chkTampertest.Text = Init(clsInit.LNGNONACTIEF)
         End If
     End Sub
 
@@ -709,9 +709,9 @@ Partial Public Class frmMain
 
     Private Sub chkBatterijTest_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBatterijTest.CheckedChanged
         If chkBatterijTest.Checked Then
-            chkBatterijTest.Text = Init(9)
+            chkBatterijTest.Text = Init(clsInit.LNGACTIEF)
         Else
-            chkBatterijTest.Text = Init(10)
+            chkBatterijTest.Text = Init(clsInit.LNGNONACTIEF)
 
 
         End If
