@@ -15,8 +15,6 @@ Module ModLang
     Public ml_resource(MAXKEY) As String
 
     Public Function ml_string(ByVal StringID As Integer, Optional ByVal Text As String = "") As String
-        Dim KeyText As String
-
         ' IDs at or above MAXKEY return an empty string, not the fallback text.
         If StringID < MAXKEY Then
             ' An empty slot means no file loaded supplied this ID.
@@ -26,8 +24,7 @@ Module ModLang
                 Return ml_resource(StringID)
             End If
         Else
-            KeyText = ""
-            Return KeyText
+            Return ""
         End If
 
     End Function

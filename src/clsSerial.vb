@@ -23,7 +23,6 @@ Public Class clsSerial
     ''' time slice.
     ''' </summary>
     Public Sub serial()
-        Dim N As System.Threading.Thread = System.Threading.Thread.CurrentThread
         Threading.Thread.Sleep(sleeptime)
 
     End Sub

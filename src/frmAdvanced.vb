@@ -137,11 +137,11 @@ Public Class frmAdvanced
             End If
         End If
 
-        frmMain.cmbRemote.SelectedIndex() = frmMain.InstelSirene.RemoteTestActiveren
+        frmMain.cmbRemote.SelectedIndex = frmMain.InstelSirene.RemoteTestActiveren
         frmMain.cmbBatterijtestfrequentie.SelectedIndex = frmMain.InstelSirene.Batterijtestfrequentie - 1
         ' The index is copied as is, so the main form's polarity list must have the same order:
         ' Positief, then Negatief.
-        frmMain.cmbPolariteit.SelectedIndex() = cmbPolariteit.SelectedIndex
+        frmMain.cmbPolariteit.SelectedIndex = cmbPolariteit.SelectedIndex
     End Sub
 
     Public Sub New()

@@ -133,7 +133,7 @@ Partial Public Class frmMain
         ToolStripStatusDevice.Text = ml_string(240, "Verbinding met sirene is niet geslaagd")
         ' Interval is in milliseconds, so this is 40 ms counted in TxTimer intervals and rounded
         ' to an Integer. Example: Interval 10 gives 4.
-        Me.MaxTimeout = 40 / Me.TxTimer.Interval * 1
+        Me.MaxTimeout = 40 / Me.TxTimer.Interval
         ' The timer is enabled before the port is opened, so it keeps running when Open fails.
         Me.TxTimer.Enabled = True
         If Me.SerialPort.IsOpen Then Me.SerialPort.Close()
@@ -259,10 +259,10 @@ SetSerialError:
         Me.SerialPort.Write(SERNACK)
     End Sub
     Public Sub ClearInStelling()
-        Me.InstelSirene.Siemenstest = False
-        Me.InstelSirene.Holdofftest = False
-        Me.InstelSirene.Geluidstest = False
-        Me.InstelSirene.Tampertest = False
+        InstelSirene.Siemenstest = False
+        InstelSirene.Holdofftest = False
+        InstelSirene.Geluidstest = False
+        InstelSirene.Tampertest = False
     End Sub
     Private Sub MakeTransmitTable()
         Dim DebLsb As Byte
@@ -376,14 +376,12 @@ SetSerialError:
         Dim ed As Integer 'dag event
         Dim ew As Integer 'week event
         Dim i As Integer 'teller
-        Dim RetSiemens As Integer
 
         For i = MAXSIEMENSWAARDE To 1 Step -1
             If Not (serRxBuf(i) = 0) Then
-                ' A raw 0 keeps the old entry instead of dividing by zero. RetSiemens is an
-                ' Integer, so the quotient is rounded: raw 100 gives 32.20, stored as 32.
-                RetSiemens = 3220.1405 / (serRxBuf(i))
-                SiemensWaarde(i) = RetSiemens
+                ' A raw 0 keeps the old entry instead of dividing by zero. SiemensWaarde holds
+                ' Integers, so the quotient is rounded: raw 100 gives 32.20, stored as 32.
+                SiemensWaarde(i) = 3220.1405 / (serRxBuf(i))
             End If
         Next
         For i = 1 To MAXEVENEMENT
@@ -412,7 +410,6 @@ SetSerialError:
         Dim RxMsb As Byte
         Dim RxLsb As Byte
         Dim Dectemp As Integer
-        Dim RetTempHoldoff As Double
         IngesteldSirene.EvenementenTeller = serRxBuf(5)
         IngesteldSirene.BatterijMaandTeller = serRxBuf(6)
         IngesteldSirene.Firmware = serRxBuf(8)
@@ -487,8 +484,7 @@ SetSerialError:
         Dectemp = (RxMsb * 256 + RxLsb)
 
         ' Example: raw 1000 gives (4.48 + 0.2) * 2.7273 = 12.98.
-        RetTempHoldoff = ((Dectemp * 0.00448) + 0.2) * 2.772727272727273
-        IngesteldSirene.Holdoffmeting = RetTempHoldoff
+        IngesteldSirene.Holdoffmeting = ((Dectemp * 0.00448) + 0.2) * 2.772727272727273
         ' A requested test is dropped from the next send once the read-back reports it, and the
         ' screen is flagged for refresh.
         If InstelSirene.Siemenstest = True Then
@@ -551,7 +547,6 @@ SetSerialError:
 
 
         Dim i As Integer
-        Dim t1 As Integer
         Dim hexTemp As String
         Dim DebMsb As Integer
         Dim DebLsb As Integer
@@ -561,8 +556,7 @@ SetSerialError:
         For i = 1 To Length
             chkSUM = chkSUM Xor Convert.ToInt32(RxBuf(i))
         Next i
-        t1 = chkSUM
-        hexTemp = CStr(t1.ToString(ml_string(178, "X")))
+        hexTemp = chkSUM.ToString(ml_string(178, "X"))
         DebMsb = Convert.ToByte(Mid(hexTemp, 1, 2), 16)
         DebLsb = Convert.ToByte(Mid(hexTemp, 3, 2), 16)
         Return (Chr(DebLsb))

@@ -5,7 +5,6 @@ Imports System.io
 Imports System.Data
 Imports System.Text
 Imports System.ComponentModel
-Imports System.data.OleDb
 
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form

@@ -6,9 +6,6 @@ Imports RendaVan.ModLang
 Partial Public Class frmMain
 	Inherits System.Windows.Forms.Form
 
-#Region "Windows Form Designer generated code "
-#End Region
-
 	Private Sub frmMain_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 
         ' Activation can happen many times, so the Contains check keeps the password-only tone

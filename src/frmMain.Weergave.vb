@@ -1,5 +1,4 @@
 Imports RendaVan.ModVar
-Imports RendaVan.ModCom
 Imports RendaVan.ModLang
 
 Partial Public Class frmMain

@@ -1,7 +1,6 @@
 Imports System.Threading
 Imports System.ComponentModel
 Imports System.IO.Ports
-Imports System.Net.WebRequestMethods
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmMain
