@@ -1,4 +1,4 @@
-''' <summary>The serial jobs, through frmMain and the siren stand-in on a pseudo-terminal.</summary>
+''' <summary>Reading, programming and testing the siren, through frmMain and the siren stand-in on a pseudo-terminal.</summary>
 <TestFixture>
 Public Class SerialTests
 
