@@ -394,7 +394,7 @@ Partial Public Class frmMain
         frmTryEvenement.visualevenementen()
 
     End Sub
-    Dim oldTimeEvent As Integer
+    Dim oldEvenementenTeller As Integer
     Public Sub visualEvenement(ByVal visual As Boolean)
         ' mutatie vanaf 01->03
         'de evenementen het laatste eerst 
@@ -435,8 +435,8 @@ Partial Public Class frmMain
         Next
         ' The list is rebuilt only when the siren's event counter moves or a redraw is forced with
         ' visual = True. Polling alone does not redraw an unchanged log.
-        If oldTimeEvent <> IngesteldSirene.EvenementenTeller Or visual Then
-            oldTimeEvent = IngesteldSirene.EvenementenTeller
+        If oldEvenementenTeller <> IngesteldSirene.EvenementenTeller Or visual Then
+            oldEvenementenTeller = IngesteldSirene.EvenementenTeller
 
             visualDebugEvenementen()
             LstEvenementen.Items.Clear()
